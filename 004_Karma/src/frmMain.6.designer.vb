@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdSFX1 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents tlpSoundEffects As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cmdSFX10 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX9 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX8 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX7 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX6 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX5 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX4 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX3 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdSFX2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cmdEditNSD As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents cbViewNSD As System.Windows.Forms.CheckBox
+    Friend WithEvents menuShuffleDJSongs As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LRMeterMain As Privitra.LRMeters.LRMeter
+    Friend WithEvents MenuMP3Gdownloads As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tlpSearch As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ulSearch As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents txtSearch As System.Windows.Forms.TextBox
+    Friend WithEvents tlpTopPanel As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpPitchControl As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpCDGtiming As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpVolume As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents MenuRemoteControl As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents timerCommandsCheck As System.Windows.Forms.Timer
+    Friend WithEvents lblRemoteControl As System.Windows.Forms.Label
+    Friend WithEvents cmdStop As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents tlpSecondaryControls As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tlpEqualizer As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ulEqualizer As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents ulSongPosition As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents usbEQ10 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ09 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ08 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ07 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ06 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ05 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ04 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ03 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ02 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents usbEQ01 As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
+    Friend WithEvents panelEQheader As System.Windows.Forms.Panel
+End Class
