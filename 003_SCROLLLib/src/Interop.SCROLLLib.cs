@@ -120,3 +120,48 @@ public interface _DScroll
 }
 	#endregion
 }
+namespace SCROLLLib
+{
+	/// <summary>
+	/// The scroller's event dispinterface (IID C15CF696-..., the one Init() looks up); the control
+	/// raises no event that is used, so it declares none.
+	/// </summary>
+	[System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("C15CF696-5E6B-11D6-ACCB-003005058CDE"), System.Runtime.InteropServices.InterfaceType(System.Runtime.InteropServices.ComInterfaceType.InterfaceIsIDispatch), System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
+	public interface _DScrollEvents
+	{
+	}
+	[System.Runtime.InteropServices.ComVisible(false), System.Runtime.InteropServices.ComEventInterface(typeof(_DScrollEvents), typeof(_DScrollEvents_EventProvider))]
+	public interface _DScrollEvents_Event
+	{
+	}
+	[System.Runtime.InteropServices.ComImport, System.Runtime.InteropServices.Guid("C15CF695-5E6B-11D6-ACCB-003005058CDE"), System.Runtime.InteropServices.CoClass(typeof(ScrollClass))]
+	public interface Scroll : _DScroll, _DScrollEvents_Event
+	{
+	}
+	internal sealed partial class _DScrollEvents_EventProvider
+	{
+		/// <summary>
+		/// Unadvises every sink that was advised and releases the connection point.
+		/// </summary>
+		public void Finalize()
+		{
+			System.Threading.Monitor.Enter(this);
+			try
+			{
+				if (this.m_ConnectionPoint != null)
+				{
+					foreach (_DScrollEvents_SinkHelper helper in this.m_aEventSinkHelpers)
+					{
+						this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+					}
+					System.Runtime.InteropServices.Marshal.ReleaseComObject(this.m_ConnectionPoint);
+					this.m_ConnectionPoint = null;
+				}
+			}
+			finally
+			{
+				System.Threading.Monitor.Exit(this);
+			}
+		}
+	}
+}

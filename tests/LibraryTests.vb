@@ -1,0 +1,96 @@
+Imports Xunit
+Imports Privitra.ThreadedMarquee
+Imports Privitra.LRMeters
+Imports Un4seen.Bass
+
+Public Class MarqueeTests
+
+    <Fact>
+    Public Sub TextScrollsLeftAndWrapsAtTheLeftEdge()
+        Using control As New MarqueeControl
+            control.Width = 200
+            control.Text = "Karaoke"
+            control.ScrollAmount = 4
+            control.ScrollInterval = 5
+            control.CreateControl()
+            control.MarqueeTextLabel.Left = 50
+            control.Scrolling = True
+            Assert.True(PumpUntil(Function() control.MarqueeTextLabel.Left < 50))
+            Assert.Equal(0, (50 - control.MarqueeTextLabel.Left) Mod 4)
+            control.MarqueeTextLabel.Left = -(control.MarqueeTextLabel.Width) - 1
+            Assert.True(PumpUntil(Function() control.MarqueeTextLabel.Left = control.Width))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValuesReachTheMarqueeOnItsOwnThread()
+        Using owner As New Form, marquee As New Marquee
+            owner.Controls.Add(marquee)
+            owner.Show()
+            Dim host As ThreadedMarqueeHostForm = DirectCast(FieldOf(marquee, "MarqueeControl"), ThreadedMarqueeHostForm)
+            Try
+                marquee.Text = "Next: Alice"
+                marquee.ForeColor = Color.Yellow
+                Dim seen As String = Nothing, seenColor As Color, hostThread As Integer
+                host.Invoke(Sub()
+                                seen = host.HostedMarquee.Text
+                                seenColor = host.HostedMarquee.ForeColor
+                                hostThread = Threading.Thread.CurrentThread.ManagedThreadId
+                            End Sub)
+                Assert.Equal("Next: Alice", seen)
+                Assert.Equal(Color.Yellow.ToArgb(), seenColor.ToArgb())
+                Assert.NotEqual(Threading.Thread.CurrentThread.ManagedThreadId, hostThread)
+            Finally
+                host.Invoke(Sub() host.Close())
+            End Try
+        End Using
+    End Sub
+
+End Class
+
+Public Class LRMeterTests
+
+    <Fact>
+    Public Sub BarsClearWhenTheMeterIsDisabledOrHasNoStream()
+        Using control As New LRMeterControl
+            control.CreateControl()
+            control.lblLeftMeter.Width = 50
+            control.lblRightMeter.Width = 50
+            control.MeterEnabled = False
+            Assert.Equal(0, control.lblLeftMeter.Width + control.lblRightMeter.Width)
+
+            control.lblLeftMeter.Width = 50
+            control.RefreshInterval = 5
+            control.BassStream = 0
+            control.MeterEnabled = True
+            Assert.True(PumpUntil(Function() control.lblLeftMeter.Width = 0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BarsFollowAPlayingStreamAndClearWhenItStops()
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "lrmeter-test.wav")
+        WriteWav(path, 0.5)
+        Dim stream As Integer = Bass.BASS_StreamCreateFile(path, 0, 0, BASSFlag.BASS_DEFAULT)
+        Using owner As New Form, meter As New LRMeter
+            owner.Controls.Add(meter)
+            owner.Show()
+            Dim host As HostForm = DirectCast(FieldOf(meter, "MarqueeControl"), HostForm)
+            Try
+                meter.RefreshInterval = 10
+                meter.BassStream = stream
+                meter.MeterEnabled = True
+                Bass.BASS_ChannelPlay(stream, False)
+                Dim width As Func(Of Integer) = Function() CInt(host.Invoke(Function() host.HostedMeter.lblLeftMeter.Width))
+                Assert.True(PumpUntil(Function() width() > 0))
+                ' The half-second stream ends by itself and the bars go back to nothing.
+                Assert.True(PumpUntil(Function() width() = 0))
+                Assert.False(Bass.BASS_ChannelPlay(0, False))
+            Finally
+                host.Invoke(Sub() host.Close())
+                Bass.BASS_StreamFree(stream)
+            End Try
+        End Using
+    End Sub
+
+End Class

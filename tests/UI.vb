@@ -1,0 +1,38 @@
+Imports System.Threading
+
+''' <summary>Helpers for tests that drive forms: tests run one at a time, under Xvfb.</summary>
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+Module UI
+
+    ''' <summary>Runs this thread's messages until the condition holds or the time is up.</summary>
+    Function PumpUntil(ByVal condition As Func(Of Boolean), Optional ByVal milliseconds As Integer = 3000) As Boolean
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If clock.ElapsedMilliseconds > milliseconds Then Return False
+            Application.DoEvents()
+            Thread.Sleep(5)
+        Loop
+        Return True
+    End Function
+
+    ''' <summary>The value of a private field.</summary>
+    Function FieldOf(ByVal owner As Object, ByVal name As String) As Object
+        Return owner.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(owner)
+    End Function
+
+    ''' <summary>Writes a 16-bit stereo 44.1 kHz tone of the given length.</summary>
+    Sub WriteWav(ByVal path As String, ByVal seconds As Double)
+        Dim samples As Integer = CInt(44100 * seconds)
+        Using w As New IO.BinaryWriter(IO.File.Create(path))
+            w.Write("RIFF".ToCharArray()) : w.Write(36 + samples * 4) : w.Write("WAVE".ToCharArray())
+            w.Write("fmt ".ToCharArray()) : w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(2))
+            w.Write(44100) : w.Write(44100 * 4) : w.Write(CShort(4)) : w.Write(CShort(16))
+            w.Write("data".ToCharArray()) : w.Write(samples * 4)
+            For i As Integer = 0 To samples - 1
+                Dim v As Short = CShort(8000 * Math.Sin(2 * Math.PI * 440 * i / 44100))
+                w.Write(v) : w.Write(v)
+            Next
+        End Using
+    End Sub
+
+End Module
