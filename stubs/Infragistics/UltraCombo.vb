@@ -1,0 +1,102 @@
+' Stand-in for Infragistics' UltraCombo (namespace Infragistics.Win.UltraWinGrid): a Windows Forms
+' combo box that lists its DataSource by DisplayMember, with the rows of a grid and RowSelected
+' raised when a row is picked.
+
+Namespace Infragistics.Win.UltraWinGrid
+
+    Public Class UltraCombo
+        Inherits ComboBox
+        Implements ISupportInitialize
+
+        Public Event RowSelected(ByVal sender As Object, ByVal e As RowSelectedEventArgs)
+
+        Private ReadOnly list As New RowList
+        Private ReadOnly layout As New UltraGridLayout(Nothing)
+        Private ReadOnly appearanceSlot As AppearanceSlot
+
+        Public Sub New()
+            appearanceSlot = New AppearanceSlot(AddressOf ApplyAppearance)
+            list.Band = layout.Bands(0)
+        End Sub
+
+        Public Shadows Property DataSource() As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(ByVal value As Object)
+                list.Band = layout.Bands(0)
+                list.SetSource(value)
+                MyBase.DataSource = value
+            End Set
+        End Property
+
+        Public ReadOnly Property DisplayLayout() As UltraGridLayout
+            Get
+                Return layout
+            End Get
+        End Property
+
+        Public ReadOnly Property Rows() As RowsCollection
+            Get
+                Return New RowsCollection(list)
+            End Get
+        End Property
+
+        ''' <summary>The row shown; Nothing when none is.</summary>
+        Public Property SelectedRow() As UltraGridRow
+            Get
+                list.EnsureSynced()
+                If SelectedIndex < 0 OrElse SelectedIndex >= list.Rows.Count Then Return Nothing
+                Return list.Rows(SelectedIndex)
+            End Get
+            Set(ByVal value As UltraGridRow)
+                SelectedIndex = If(value Is Nothing, -1, value.Index)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
+            MyBase.OnSelectedIndexChanged(e)
+            RaiseEvent RowSelected(Me, New RowSelectedEventArgs(SelectedRow))
+        End Sub
+
+        Public Property Appearance() As Appearance
+            Get
+                Return appearanceSlot.Value
+            End Get
+            Set(ByVal value As Appearance)
+                appearanceSlot.Value = value
+            End Set
+        End Property
+
+        Private Sub ApplyAppearance()
+            If appearanceSlot Is Nothing Then Return
+            Dim look As Appearance = appearanceSlot.Value
+            If Not look.BackColor.IsEmpty Then BackColor = look.BackColor
+            If Not look.ForeColor.IsEmpty Then ForeColor = look.ForeColor
+            Font = look.FontData.Apply(Font)
+        End Sub
+
+        Public Shadows Property DropDownStyle() As UltraComboStyle
+            Get
+                Return If(MyBase.DropDownStyle = ComboBoxStyle.DropDownList, UltraComboStyle.DropDownList, UltraComboStyle.DropDown)
+            End Get
+            Set(ByVal value As UltraComboStyle)
+                MyBase.DropDownStyle = If(value = UltraComboStyle.DropDownList, ComboBoxStyle.DropDownList, ComboBoxStyle.DropDown)
+            End Set
+        End Property
+
+        Public Property BorderStyle() As UIElementBorderStyle
+        Public Property ButtonAppearance() As Appearance = New Appearance
+        Public ReadOnly Property CheckedListSettings() As New UltraWinEditors.CheckedListSettings
+        Public Property LimitToList() As Boolean
+        Public Property UseAppStyling() As Boolean
+        Public Property UseOsThemes() As DefaultableBoolean
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
