@@ -116,6 +116,15 @@ Public Class clsLSPlayer
       picVideo1.BackgroundImageLayout = ImageLayout.None
       picVideo2.BackgroundImageLayout = ImageLayout.None
    End Sub
+   ''' <summary>
+   ''' The channel routing of MPX: both channels as they are, or the left or the right one on both
+   ''' outputs.
+   ''' </summary>
+   Friend Enum MPX_Values
+      Stereo
+      Left
+      Right
+   End Enum
    Friend Enum FileTypes
       NotSupported
       AudioOnly

@@ -236,7 +236,7 @@ Partial Friend NotInheritable Class frmMain
         If Not AppIsLoading Then
             Player1.SetVideoAspectRatio(0, 1)
             Player2.SetVideoAspectRatio(0, 1)
-            If PlayerMain.IsLoaded And PlayerMain.CDGengine = CDGenums.KCDG Then PlayerMain.ResizeKCDGs()
+            If PlayerMain.IsLoaded And PlayerMain.CDGengine = CDGEngines.KCDG Then PlayerMain.ResizeKCDGs()
         End If
     End Sub
 

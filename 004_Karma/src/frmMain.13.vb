@@ -271,11 +271,11 @@ Partial Friend NotInheritable Class frmMain
         ' The first checked button wins. Only one should be checked at a time.
         Select Case True
         Case rbMPXStereo.Checked
-            PlayerMain.MPX = CLSPlayer.MPX_Values.Stereo
+            PlayerMain.MPX = clsLSPlayer.MPX_Values.Stereo
         Case rbMPXLeft.Checked
-            PlayerMain.MPX = CLSPlayer.MPX_Values.Left
+            PlayerMain.MPX = clsLSPlayer.MPX_Values.Left
         Case rbMPXRight.Checked
-            PlayerMain.MPX = CLSPlayer.MPX_Values.Right
+            PlayerMain.MPX = clsLSPlayer.MPX_Values.Right
         End Select
     End Sub
 
@@ -451,11 +451,11 @@ Partial Friend NotInheritable Class frmMain
         ' Checking a radio button raises CheckedChanged, and SetMPX assigns the same MPX value
         ' again. This happens only when the button was not already checked.
         Select Case CurrentSong.MPX
-        Case CLSPlayer.MPX_Values.Stereo
+        Case clsLSPlayer.MPX_Values.Stereo
             Me.rbMPXStereo.Checked = True
-        Case CLSPlayer.MPX_Values.Left
+        Case clsLSPlayer.MPX_Values.Left
             Me.rbMPXLeft.Checked = True
-        Case CLSPlayer.MPX_Values.Right
+        Case clsLSPlayer.MPX_Values.Right
             Me.rbMPXRight.Checked = True
         End Select
 

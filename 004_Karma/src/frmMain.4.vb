@@ -53,4 +53,8 @@ Partial Friend NotInheritable Class frmMain
     ''' Setting Nothing stops them all.
     ''' </summary>
     Friend WithEvents PlayerMain As clsLSPlayer
+    ''' <summary>
+    ''' The waveform of the song in PlayerMain, drawn into pbSongPosition.
+    ''' </summary>
+    Friend wf As Un4seen.Bass.Misc.WaveForm
 End Class

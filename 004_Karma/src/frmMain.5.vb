@@ -21,6 +21,22 @@ Partial Friend NotInheritable Class frmMain
     Dim Muted As Boolean
     Dim PreMutedVolumeLevel As Integer
 
+    ''' <summary>
+    ''' Starts the audio engine on the default device and creates the four players and the two
+    ''' video windows that the rest of the start-up sets up.
+    ''' </summary>
+    Private Sub INIT()
+        Un4seen.Bass.Bass.BASS_Init(-1, 44100, Un4seen.Bass.BASSInit.BASS_DEVICE_DEFAULT, Me.Handle)
+
+        Player1 = New clsLSPlayer
+        Player2 = New clsLSPlayer
+        PlayerTemp = New clsLSPlayer
+        PlayerSFX = New clsLSPlayer
+
+        frmVideo1 = New frmVideo
+        frmVideo2 = New frmVideo
+    End Sub
+
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
         ZeroMeters()

@@ -15,20 +15,6 @@ Imports Karma.Playlist
 Partial Friend NotInheritable Class frmMain
     Inherits System.Windows.Forms.Form
 
-#Region " Public Declarations "
-
-    Friend WithEvents splitMediaRotation As System.Windows.Forms.SplitContainer
-    Friend WithEvents splitMain As System.Windows.Forms.SplitContainer
-    Friend WithEvents splitVideo1Playlist As System.Windows.Forms.SplitContainer
-    Friend WithEvents panelPlaylist As System.Windows.Forms.Panel
-    Friend WithEvents panelRotation As System.Windows.Forms.Panel
-    Friend WithEvents panelMedia As System.Windows.Forms.Panel
-    Friend WithEvents panelMain1 As System.Windows.Forms.Panel
-    Friend WithEvents panelMain2 As System.Windows.Forms.Panel
-    Friend WithEvents panelVideo As System.Windows.Forms.Panel
-
-#End Region
-
 #Region " Methods "
 
     ''' <summary>

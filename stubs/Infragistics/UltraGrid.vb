@@ -8,17 +8,9 @@ Namespace Infragistics.Win.UltraWinGrid
     Public Class UltraGridUIElement
         Inherits UIElement
 
-        Private ReadOnly grid As UltraGrid
-
         Friend Sub New(ByVal grid As UltraGrid)
-            MyBase.New(Nothing)
-            Me.grid = grid
+            MyBase.New(Nothing, Function(point) grid.RowAt(point))
         End Sub
-
-        ''' <summary>What lies at a point of the grid (client coordinates): its row, or blank space.</summary>
-        Public Function ElementFromPoint(ByVal point As Point) As UIElement
-            Return New UIElement(grid.RowAt(point))
-        End Function
     End Class
 
     Public Class RowScrollRegion

@@ -157,10 +157,17 @@ Namespace Infragistics.Win
     ''' </summary>
     Public Class UIElement
         Private ReadOnly context As Object
+        Private ReadOnly hitTest As Func(Of Point, Object)
 
-        Friend Sub New(ByVal context As Object)
+        Friend Sub New(ByVal context As Object, Optional ByVal hitTest As Func(Of Point, Object) = Nothing)
             Me.context = context
+            Me.hitTest = hitTest
         End Sub
+
+        ''' <summary>What lies at a point of the control (client coordinates).</summary>
+        Public Function ElementFromPoint(ByVal point As Point) As UIElement
+            Return New UIElement(If(hitTest Is Nothing, Nothing, hitTest(point)), hitTest)
+        End Function
 
         Public Function GetContext(ByVal type As Type, ByVal checkParentElementContexts As Boolean) As Object
             If context IsNot Nothing AndAlso type.IsInstanceOfType(context) Then Return context

@@ -1,0 +1,3 @@
+Friend Class frmActivate
+
+End Class

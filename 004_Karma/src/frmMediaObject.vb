@@ -1,0 +1,3 @@
+Friend Class frmMediaObject
+
+End Class
