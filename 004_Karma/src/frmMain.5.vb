@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class frmMain
         frmVideo2 = New frmVideo
     End Sub
 
-    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ZeroMeters()
 
@@ -267,7 +267,7 @@ Partial Friend NotInheritable Class frmMain
 
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If My.Settings.ConfirmAppExit Then
             ' Cancelling returns before anything is saved or closed.
             If MsgBox("Are you sure you wish to exit?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Confirmation") <> MsgBoxResult.Yes Then
@@ -313,11 +313,11 @@ Partial Friend NotInheritable Class frmMain
     ''' <summary>
     ''' End stops the whole process at once, including the second screen and any other open forms.
     ''' </summary>
-    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub frmMain_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         End
     End Sub
 
-    Friend Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Friend Sub frmMain_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.F1
                 ' While DrunkSafetyON is set, every function key except F2 is ignored and the key
@@ -431,7 +431,7 @@ Partial Friend NotInheritable Class frmMain
         End Select
     End Sub
 
-    Private Sub frmMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub frmMain_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' A key typed anywhere outside the search box moves focus there. Only letters, digits,
         ' punctuation and symbols are appended, so a space typed outside the box is not added.
         If txtSearch.Focused = False Then

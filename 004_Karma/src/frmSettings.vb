@@ -8,7 +8,7 @@ Partial Friend Class frmSettings
     'the contols that handle browse and loading of graphic, sfx, and lyric files
 
 
-    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'Karma Tab
 
@@ -173,7 +173,7 @@ Partial Friend Class frmSettings
     ''' A form-level KeyDown only sees keys pressed in child controls when the form's KeyPreview is
     ''' True.
     ''' </summary>
-    Private Sub frmSettings_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmSettings_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         Select Case e.KeyCode
             Case Keys.Escape
                 ' Escape behaves like OK: changes are saved and the window hidden, not discarded.
