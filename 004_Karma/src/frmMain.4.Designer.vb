@@ -403,7 +403,6 @@ Partial Class frmMain
         Me.Controls.Add(Me.splitMain)
         Me.Controls.Add(Me.tlpSecondaryControls)
         Me.Controls.Add(Me.tlpTopPanel)
-        Me.Enabled = False
         Me.ForeColor = System.Drawing.Color.LightGray
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True

@@ -239,6 +239,8 @@ Partial Friend NotInheritable Class frmMain
         Me.Text = Application.ProductName & "        Licensed to " & LicensedTo
         Me.lblKarmaLicensedTo.Text = Application.ProductName & "        Licensed to " & LicensedTo
 
+        ' The window is not disabled in the designer, as Mono can't enable a main window again
+        ' once it was created disabled; it is hidden while it loads anyway.
         Me.Enabled = True
 
         ' The loading flag is cleared only after the data, grids and layout are all in place.

@@ -4,7 +4,7 @@
 Friend Class frmSplash
 
     ''' <summary>
-    ''' Fades the window out over half a second, then hides it.
+    ''' Fades the window out over half a second, then closes it.
     ''' </summary>
     Friend Sub FadeAway()
         For level As Integer = 10 To 1 Step -1
@@ -12,8 +12,7 @@ Friend Class frmSplash
             Me.Refresh()
             System.Threading.Thread.Sleep(50)
         Next
-        Me.Hide()
-        Me.Opacity = 1
+        Me.Close()
     End Sub
 
 End Class

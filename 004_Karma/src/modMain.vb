@@ -9,7 +9,7 @@ Module modMain
     ''' </summary>
     Friend DataShowFilePath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Karma Data\DataShow.xml"
     Friend BootLogFilePath As String = Application.StartupPath & "\BootLog.txt"
-    Friend UnZipPath As String = Application.StartupPath & "\TempUnzipT"
+    Friend UnZipPath As String = Application.StartupPath & "\TempUnZipT"
     Friend RemoteToReceiverFilePath As String
     Friend ReceiverToRemoteFilePath As String
     Friend KioskToReceiverFilePath As String
@@ -235,9 +235,9 @@ Module modMain
     End Sub
 
     Friend Sub ClearUnZipFolders()
-        ClearFolderOfFiles(Application.StartupPath & "\TempUnzip1")
-        ClearFolderOfFiles(Application.StartupPath & "\TempUnzip2")
-        ClearFolderOfFiles(Application.StartupPath & "\TempUnzipT")
+        ClearFolderOfFiles(Application.StartupPath & "\TempUnZip1")
+        ClearFolderOfFiles(Application.StartupPath & "\TempUnZip2")
+        ClearFolderOfFiles(Application.StartupPath & "\TempUnZipT")
     End Sub
 
     ''' <summary>
@@ -298,6 +298,12 @@ Module modMain
         ReceiverToRemoteFilePath = CommandsPath & "ReceiverToRemote.txt"
         KioskToReceiverFilePath = CommandsPath & "KioskToReceiver.txt"
         ReceiverToKioskFilePath = CommandsPath & "ReceiverToKiosk.txt"
+        ' The data folders, and the players' unzip folders beside the program, are made the first
+        ' time they are needed.
+        For Each folder As String In New String() {BadFilesFolderPath, DataSingerHistoryFolderPath, PlaylistsPath, SkinsPath, EQsPath, SingerListsPath, SFXPath, VenueMessagesPath, CommandsPath, _
+                                                   Application.StartupPath & "\TempUnZip1", Application.StartupPath & "\TempUnZip2", Application.StartupPath & "\TempUnZipT", Application.StartupPath & "\TempUnZipSFX"}
+            IO.Directory.CreateDirectory(folder)
+        Next
     End Sub
 
     ''' <summary>
