@@ -34,12 +34,6 @@ End Class
 <Collection("Karma")>
 Public Class DataTests
 
-    Private Shared Function NewFolder() As String
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "karma-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
-        IO.Directory.CreateDirectory(folder)
-        Return folder
-    End Function
-
     <Fact>
     Public Sub SaveDataWritesTheThreeFilesAndReadDataReadsThemBackWithNullsFixed()
         Dim folder As String = NewFolder()

@@ -35,4 +35,22 @@ Module UI
         End Using
     End Sub
 
+    ''' <summary>Writes MPEG-1 layer III frames (128 kbit/s, 44.1 kHz) of silence, about this long.</summary>
+    Sub WriteMp3(ByVal path As String, ByVal seconds As Double)
+        Dim frame(416) As Byte
+        frame(0) = &HFF : frame(1) = &HFB : frame(2) = &H90 : frame(3) = &H64
+        Using output As IO.FileStream = IO.File.Create(path)
+            For i As Integer = 1 To CInt(seconds * 44100 / 1152)
+                output.Write(frame, 0, frame.Length)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>A new empty folder, its path ending in the separator.</summary>
+    Function NewFolder() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "karma-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(folder)
+        Return folder
+    End Function
+
 End Module
