@@ -563,8 +563,11 @@ Namespace Infragistics.Win.UltraWinGrid
             view = TryCast(source, DataView)
             If view IsNot Nothing Then
                 For Each dataColumn As DataColumn In view.Table.Columns
-                    If Band.Columns.Find(dataColumn.ColumnName) Is Nothing Then
+                    Dim column As UltraGridColumn = Band.Columns.Find(dataColumn.ColumnName)
+                    If column Is Nothing Then
                         Band.Columns.Add(New UltraGridColumn(dataColumn.ColumnName) With {.DataType = dataColumn.DataType})
+                    Else
+                        column.DataType = dataColumn.DataType
                     End If
                 Next
             End If

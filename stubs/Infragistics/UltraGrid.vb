@@ -207,7 +207,8 @@ Namespace Infragistics.Win.UltraWinGrid
             applyingColumns = True
             Try
                 Dim ordered As List(Of UltraGridColumn) = band.Columns.OrderBy(Function(c) c.Header.VisiblePosition).ToList()
-                If Columns.Count <> ordered.Count OrElse ordered.Any(Function(c) Not Columns.Contains(c.Key)) Then
+                If Columns.Count <> ordered.Count OrElse ordered.Any(Function(c) Not Columns.Contains(c.Key) OrElse
+                        (TypeOf Columns(c.Key) Is DataGridViewCheckBoxColumn) <> (c.DataType Is GetType(Boolean))) Then
                     Columns.Clear()
                     For Each column As UltraGridColumn In ordered
                         Dim shown As DataGridViewColumn = If(column.DataType Is GetType(Boolean), New DataGridViewCheckBoxColumn, CType(New DataGridViewTextBoxColumn, DataGridViewColumn))

@@ -1,0 +1,80 @@
+Imports Xunit
+Imports Karma
+
+''' <summary>The licence, media and playlist dialogs, as the main window opens them.</summary>
+<Collection("Karma")>
+Public Class DialogTests
+
+    Private ReadOnly karmaProgram As KarmaProgram
+
+    Public Sub New(ByVal karmaProgram As KarmaProgram)
+        Me.karmaProgram = karmaProgram
+    End Sub
+
+    <Fact>
+    Public Sub AWrongLicenceKeyLeavesTrialModeAndNoKeyFile()
+        Using dialog As New frmActivate
+            dialog.Show(karmaProgram.Main)
+            dialog.txtName.Text = "Somebody"
+            dialog.txtKey.Text = "1234567"
+            dialog.cmdActivate.PerformClick()
+            Assert.Contains("does not match", dialog.lblStatus.Text)
+        End Using
+        Assert.False(Licensed)
+        Assert.Equal("Trial Mode", LicensedTo)
+        Assert.False(IO.File.Exists(KeyFilePath))
+    End Sub
+
+    <Fact>
+    Public Sub TheMediaDialogQueuesTheSongForTheChosenRotationSinger()
+        Dim song As String = NewFolder() & "SC05 - Band - Queued.wav"
+        WriteWav(song, 0.5)
+        ds_Show.dtPlayList.Clear()
+        ds_Show.dtRotation.AdddtRotationRow(99, "Queue Test", 0, 0, False, "")
+        Try
+            SelectedSong.Path = song : SelectedSong.Title = "Queued" : SelectedSong.Artist = "Band" : SelectedSong.DiscID = "SC05"
+            SelectedSong.Singer = "" : SelectedSong.Pitch = 0 : SelectedSong.Tempo = 0 : SelectedSong.StartPoint = 0 : SelectedSong.EndPoint = 0
+            Using dialog As New frmMediaObject
+                dialog.Show(karmaProgram.Main)
+                dialog.cbSinger.SelectedItem = "Queue Test"
+                dialog.nudPitch.Value = 2
+                dialog.cmdOK.PerformClick()
+            End Using
+            Assert.Equal(1, ds_Show.dtPlayList.Rows.Count)
+            Dim queued = ds_Show.dtPlayList(0)
+            Assert.Equal("Queue Test", queued.Singer)
+            Assert.Equal(song, queued.Path)
+            Assert.Equal(2.0F, queued.Pitch)
+            Assert.InRange(queued.Time, 0.45, 0.55)
+        Finally
+            ds_Show.dtPlayList.Clear()
+            ds_Show.dtRotation.Clear()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AnEditInThePlaylistDialogReachesTheRow()
+        Dim main As frmMain = karmaProgram.Main
+        ds_Show.dtPlayList.Clear()
+        ds_Show.dtPlayList.AdddtPlayListRow(1, "", "/songs/x.mp3", "X", "Y", "Z", 60, "01:00", False, 0, 0, 0, 0)
+        Try
+            main.ugPlaylist.Rows(0).Selected = True
+            SelectedSong.Singer = "" : SelectedSong.Pitch = 0 : SelectedSong.Tempo = 0 : SelectedSong.AutoPlay = False
+            SelectedSong.StartPoint = 0 : SelectedSong.EndPoint = 0
+            Using dialog As New frmPlaylistObject
+                dialog.Show(main)
+                dialog.nudTempo.Value = -10
+                dialog.nudEndPoint.Value = 42.5D
+                dialog.chkAutoPlay.Checked = True
+                dialog.cmdOK.PerformClick()
+            End Using
+            Dim row = ds_Show.dtPlayList(0)
+            Assert.Equal(-10.0F, row.Tempo)
+            Assert.Equal(42.5, row.EndPoint)
+            Assert.True(row.AP)
+        Finally
+            ds_Show.dtPlayList.Clear()
+        End Try
+    End Sub
+
+End Class
