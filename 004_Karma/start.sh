@@ -2,5 +2,8 @@
 # Starts Karma, built by the root build (./test.sh or dotnet build Karma.slnx -c Release), under
 # Mono: MONO_IOMAP=all lets its Windows paths stand.
 here="$(cd "$(dirname "$0")" && pwd)"
+program="$here/src/bin/${CONFIGURATION:-Release}/net48"
 export MONO_IOMAP=all
-exec mono "$here/src/bin/${CONFIGURATION:-Release}/net48/Karma.exe" "$@"
+# See stubs/monofix: keeps Mono's scrolling from waiting for ever.
+export LD_PRELOAD="$program/libmonofix.so${LD_PRELOAD:+:$LD_PRELOAD}"
+exec mono "$program/Karma.exe" "$@"

@@ -20,18 +20,18 @@ Friend Class frmAddSelectSinger
                 ' An open list keeps Enter for choosing an item, so only a closed list confirms.
                 If Not cbSingers.DroppedDown Then Call cmdOK_Click(Nothing, Nothing)
             Case Keys.Escape
-                Call Dispose()
+                Call Close()
         End Select
     End Sub
 
     Private Sub cmdOK_Click(sender As System.Object, e As System.EventArgs) Handles cmdOK.Click
         ' Text also holds typed names not in the list.
         SelectedSinger = cbSingers.Text
-        Call Dispose()
+        Call Close()
     End Sub
 
     Private Sub cmdCancel_Click(sender As System.Object, e As System.EventArgs) Handles cmdCancel.Click
-        Call Dispose()
+        Call Close()
     End Sub
 
 End Class

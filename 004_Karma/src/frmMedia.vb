@@ -320,7 +320,7 @@ Done:
                         sDiscID = Blank
                     Else
                         sDiscID = Mid(s, 1, Dash(1) - 1)
-                        sTitle = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l - 1))
+                        sTitle = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l))
                         sArtist = Mid(s, Dash(2) + l)
                     End If
                 Case modEnums.TitleFormats.ATD
@@ -330,7 +330,7 @@ Done:
                         sDiscID = Blank
                     Else
                         sArtist = Mid(s, 1, Dash(1) - 1)
-                        sTitle = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l - 1))
+                        sTitle = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l))
                         sDiscID = Mid(s, Dash(2) + l)
                     End If
                 Case modEnums.TitleFormats.TAD
@@ -340,7 +340,7 @@ Done:
                         sDiscID = Blank
                     Else
                         sTitle = Mid(s, 1, Dash(1) - 1)
-                        sArtist = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l - 1))
+                        sArtist = Mid(s, Dash(1) + l, Dash(2) - (Dash(1) + l))
                         sDiscID = Mid(s, Dash(2) + l)
                     End If
                 Case modEnums.TitleFormats.AT

@@ -74,10 +74,10 @@ Friend Class frmMediaAddEdit
                 row.EndEdit()
         End Select
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 End Class
