@@ -71,6 +71,6 @@ Friend Class frmMediaCategories
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        Dispose(True)
+        Me.Close()
     End Sub
 End Class

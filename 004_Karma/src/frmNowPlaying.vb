@@ -84,9 +84,8 @@ Friend Class frmNowPlaying
     End Sub
 
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        ' Hides rather than closes, so the form instance is kept. Search, play and Escape all end
-        ' here.
-        Me.Hide()
+        ' Closing the modal form keeps the form instance. Search, play and Escape all end here.
+        Me.Close()
     End Sub
 
     Private Sub frmNowPlaying_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -49,13 +49,13 @@ Public Class frmRemoteMode
             My.Settings.RemoteKarmaDataFolderPath = txtKarmaDataPath.Text & "\"
         End If
 
-        ' Hiding rather than closing keeps the form instance alive.
+        ' Closing the modal form keeps the form instance alive.
         Cancelled = False
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         Cancelled = True
-        Me.Hide()
+        Me.Close()
     End Sub
 End Class

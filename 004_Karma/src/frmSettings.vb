@@ -192,9 +192,9 @@ Partial Friend Class frmSettings
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         SaveChanges()
-        ' Hidden rather than closed, so the instance and its control values remain for the next
-        ' time it is shown.
-        Me.Hide()
+        ' A modal form that closes keeps its instance and control values for the next time it is
+        ' shown; closing, not hiding, also lets Mono enable the main window again.
+        Me.Close()
 
     End Sub
 

@@ -112,12 +112,12 @@ Friend Class frmSingerInRotation
     End Sub
 
     ''' <summary>
-    ''' Hide keeps the form instance alive. The grids are disabled again so they are not live while
-    ''' hidden.
+    ''' Closing the modal form keeps the form instance alive. The grids are disabled again so they
+    ''' are not live while hidden.
     ''' </summary>
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         SaveChanges()
-        Me.Hide()
+        Me.Close()
         Me.ugSingerHistory.Enabled = False
         Me.ugSingerPlaylist.Enabled = False
     End Sub
