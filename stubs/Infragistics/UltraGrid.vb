@@ -54,6 +54,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private dragRaised As Boolean
         Private anchorRow As UltraGridRow
         Private settingCurrent As Boolean
+        Private inMouseDown As Boolean
 
         Public Sub New()
             layout = New UltraGridLayout(Me)
@@ -281,6 +282,12 @@ Namespace Infragistics.Win.UltraWinGrid
             Invalidate()
         End Sub
 
+        ''' <summary>The ground is cleared first: Mono's grid leaves rows taken off its end on screen.</summary>
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            e.Graphics.Clear(BackgroundColor)
+            MyBase.OnPaint(e)
+        End Sub
+
         Protected Overrides Sub OnCellFormatting(ByVal e As DataGridViewCellFormattingEventArgs)
             MyBase.OnCellFormatting(e)
             If e.RowIndex < 0 OrElse e.RowIndex >= list.Rows.Count Then Return
@@ -338,7 +345,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Dim row As UltraGridRow = list.Rows(CurrentCell.RowIndex)
             list.ActiveRow = row
             ' Moving with the keys selects the row moved to (with Shift, the rows from the anchor).
-            If Control.MouseButtons = MouseButtons.None AndAlso CanSelect(row) Then
+            If Not inMouseDown AndAlso CanSelect(row) Then
                 If Extended() AndAlso (Control.ModifierKeys And Keys.Shift) <> 0 AndAlso anchorRow IsNot Nothing Then
                     SelectRange(row)
                 Else
@@ -380,9 +387,10 @@ Namespace Infragistics.Win.UltraWinGrid
 
 #Region "Mouse and keys"
 
-        Protected Overrides Sub OnCellMouseDown(ByVal e As DataGridViewCellMouseEventArgs)
-            If e.Button = MouseButtons.Left AndAlso e.RowIndex >= 0 AndAlso e.RowIndex < list.Rows.Count Then
-                Dim row As UltraGridRow = list.Rows(e.RowIndex)
+        Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+            Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+            If e.Button = MouseButtons.Left AndAlso hit.Type = DataGridViewHitTestType.Cell AndAlso hit.RowIndex < list.Rows.Count Then
+                Dim row As UltraGridRow = list.Rows(hit.RowIndex)
                 pressedRow = row
                 pressedAt = Control.MousePosition
                 dragRaised = False
@@ -399,7 +407,12 @@ Namespace Infragistics.Win.UltraWinGrid
                     End If
                 End If
             End If
-            MyBase.OnCellMouseDown(e)
+            inMouseDown = True
+            Try
+                MyBase.OnMouseDown(e)
+            Finally
+                inMouseDown = False
+            End Try
         End Sub
 
         Protected Overrides Sub OnMouseMove(ByVal e As MouseEventArgs)
@@ -413,11 +426,12 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
         End Sub
 
-        Protected Overrides Sub OnCellMouseUp(ByVal e As DataGridViewCellMouseEventArgs)
-            MyBase.OnCellMouseUp(e)
+        Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
+            MyBase.OnMouseUp(e)
             ' A click without a drag on one of several selected rows selects that row alone.
-            If Not dragRaised AndAlso pressedRow IsNot Nothing AndAlso e.RowIndex >= 0 AndAlso e.RowIndex < list.Rows.Count _
-                AndAlso list.Rows(e.RowIndex) Is pressedRow AndAlso Control.ModifierKeys = Keys.None AndAlso CanSelect(pressedRow) Then
+            Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+            If Not dragRaised AndAlso pressedRow IsNot Nothing AndAlso hit.RowIndex >= 0 AndAlso hit.RowIndex < list.Rows.Count _
+                AndAlso list.Rows(hit.RowIndex) Is pressedRow AndAlso Control.ModifierKeys = Keys.None AndAlso CanSelect(pressedRow) Then
                 list.SelectOnly({pressedRow})
             End If
             pressedRow = Nothing
