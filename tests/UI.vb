@@ -53,4 +53,24 @@ Module UI
         Return folder
     End Function
 
+    ''' <summary>
+    ''' Runs the action on the first shown form that is wanted, once it shows: a modal dialog's own
+    ''' message loop runs this timer too.
+    ''' </summary>
+    Sub WhenShown(ByVal isWanted As Func(Of Form, Boolean), ByVal action As Action(Of Form))
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim found As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso isWanted(f))
+                                   If found Is Nothing Then Return
+                                   timer.Stop()
+                                   action(found)
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Raises a control's event the way Windows Forms does, through its OnXxx method.</summary>
+    Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
+    End Sub
+
 End Module

@@ -361,6 +361,7 @@ Done:
                     Else
                         sTitle = Mid(s, 1, Dash(1) - 1)
                         sArtist = Mid(s, Dash(1) + l)
+                        sDiscID = Blank
                     End If
                 Case modEnums.TitleFormats.D_AT
                     If NumOfDashes <> 1 Then

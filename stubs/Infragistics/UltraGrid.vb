@@ -343,6 +343,8 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnCurrentCellChanged(e)
             If settingCurrent OrElse CurrentCell Is Nothing OrElse CurrentCell.RowIndex >= list.Rows.Count Then Return
             Dim row As UltraGridRow = list.Rows(CurrentCell.RowIndex)
+            ' Moving within the row (to another column) changes nothing.
+            If row Is list.ActiveRow Then Return
             list.ActiveRow = row
             ' Moving with the keys selects the row moved to (with Shift, the rows from the anchor).
             If Not inMouseDown AndAlso CanSelect(row) Then
