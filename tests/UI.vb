@@ -68,6 +68,25 @@ Module UI
         timer.Start()
     End Sub
 
+    ''' <summary>Every control inside a control, at any depth.</summary>
+    Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Clicks the button of a dialog (a message box, an input box) whose text is given.</summary>
+    Sub ClickButton(ByVal dialog As Form, ByVal text As String)
+        AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = text).PerformClick()
+    End Sub
+
+    ''' <summary>Answers the next file dialog with this file name.</summary>
+    Sub AnswerFileDialog(ByVal fileName As String, ByVal button As String)
+        WhenShown(Function(f) f.GetType().FullName.Contains("DialogForm"),
+                  Sub(f)
+                      AllControls(f).OfType(Of ComboBox)().First(Function(c) c.Name.ToLower().Contains("filename") OrElse c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
+                      ClickButton(f, button)
+                  End Sub)
+    End Sub
+
     ''' <summary>Raises a control's event the way Windows Forms does, through its OnXxx method.</summary>
     Sub Raise(ByVal control As Control, ByVal onEvent As String, ByVal args As EventArgs)
         control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
