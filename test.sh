@@ -5,17 +5,27 @@ cd "$(dirname "$0")"
 dotnet build Karma.slnx -c Release -nologo -v q
 # The runner goes beside the tests, so that Karma's code finds its folders beside the program.
 cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/." tests/bin/Release/net48/
+# As Karma's App.config: a failing LR meter thread (a race inside Mono) ends that thread only.
+sed -i 's#<runtime>#<runtime><legacyUnhandledExceptionPolicy enabled="1" />#' tests/bin/Release/net48/xunit.console.exe.config
 export MONO_IOMAP=all
 export LD_PRELOAD="$PWD/tests/bin/Release/net48/libmonofix.so"
 # Karma keeps its data in the home folder: the tests get a new one.
 export HOME="$(mktemp -d)"
+# Karma's second-thread windows (LR meter, marquee) can make Mono crash or wait while the process
+# ends, after every test has run: the results are read from the run's output, and a run that breaks
+# off before its end is run once more.
+log=/tmp/karma-tests.log
 set +e
-timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono tests/bin/Release/net48/xunit.console.exe tests/bin/Release/net48/Tests.dll -noshadow -parallel none | tee /tmp/karma-tests.log
-status=${PIPESTATUS[0]}
-set -e
-summary=$(grep -o 'Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*' /tmp/karma-tests.log | tail -1)
-total=$(echo "$summary" | sed 's/Total: \([0-9]*\).*/\1/')
-errors=$(echo "$summary" | sed 's/.*Errors: \([0-9]*\).*/\1/')
-failed=$(echo "$summary" | sed 's/.*Failed: \([0-9]*\)/\1/')
-echo "$((total - errors - failed)) passed, $((failed + errors)) failed"
-exit $status
+for attempt in 1 2; do
+    setsid timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono tests/bin/Release/net48/xunit.console.exe tests/bin/Release/net48/Tests.dll -noshadow -noappdomain -parallel none -verbose > "$log" 2>&1 &
+    runner=$!
+    while kill -0 $runner 2>/dev/null && ! grep -q 'Finished: *Tests' "$log"; do sleep 1; done
+    for i in $(seq 30); do kill -0 $runner 2>/dev/null && ! grep -q 'EXECUTION SUMMARY' "$log" && sleep 1; done
+    kill -- -$runner 2>/dev/null; wait $runner 2>/dev/null
+    cat "$log"
+    grep -q 'Finished: *Tests' "$log" && break
+done
+finished=$(grep -c '\[FINISHED\]' "$log")
+failed=$(grep -c '\[FAIL\]' "$log")
+echo "$((finished - failed)) passed, $failed failed"
+grep -q 'Finished: *Tests' "$log" && [ "$failed" -eq 0 ] && [ "$finished" -gt 0 ]
