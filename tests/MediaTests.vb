@@ -27,8 +27,7 @@ Public Class MediaTests
     End Sub
 
     Private Function ShownTitles() As String()
-        Dim grid = karmaProgram.Main.ugMedia
-        Return Enumerable.Range(0, grid.Rows.Count).Select(Function(i) CStr(grid.Rows(i).Cells("Title").Value)).ToArray()
+        Return ColumnValues(karmaProgram.Main.ugMedia, "Title")
     End Function
 
     <Fact>

@@ -21,11 +21,11 @@ Public Class PlaylistTests
     End Sub
 
     Private Function Titles() As String()
-        Return Enumerable.Range(0, main.ugPlaylist.Rows.Count).Select(Function(i) CStr(main.ugPlaylist.Rows(i).Cells("Title").Value)).ToArray()
+        Return ColumnValues(main.ugPlaylist, "Title")
     End Function
 
     Private Function Singers() As String()
-        Return Enumerable.Range(0, main.ugPlaylist.Rows.Count).Select(Function(i) CStr(main.ugPlaylist.Rows(i).Cells("Singer").Value)).ToArray()
+        Return ColumnValues(main.ugPlaylist, "Singer")
     End Function
 
     Private Sub Queue(ByVal singer As String, ByVal title As String)

@@ -25,7 +25,7 @@ Public Class RotationTests
     End Sub
 
     Private Function RotationSingers() As String()
-        Return Enumerable.Range(0, main.ugRotation.Rows.Count).Select(Function(i) CStr(main.ugRotation.Rows(i).Cells("Singer").Value)).ToArray()
+        Return ColumnValues(main.ugRotation, "Singer")
     End Function
 
     Private Function UpNext() As String
@@ -37,7 +37,7 @@ Public Class RotationTests
     End Sub
 
     Private Function PlaylistTitles() As String()
-        Return Enumerable.Range(0, main.ugPlaylist.Rows.Count).Select(Function(i) CStr(main.ugPlaylist.Rows(i).Cells("Title").Value)).ToArray()
+        Return ColumnValues(main.ugPlaylist, "Title")
     End Function
 
     Private Sub Insert(ByVal singer As String)

@@ -92,4 +92,9 @@ Module UI
         control.GetType().GetMethod(onEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(control, {args})
     End Sub
 
+    ''' <summary>One column's values, row by row in the order the grid shows them.</summary>
+    Function ColumnValues(ByVal grid As Infragistics.Win.UltraWinGrid.UltraGrid, ByVal key As String) As String()
+        Return Enumerable.Range(0, grid.Rows.Count).Select(Function(i) CStr(grid.Rows(i).Cells(key).Value)).ToArray()
+    End Function
+
 End Module
