@@ -5,7 +5,7 @@ cd "$(dirname "$0")"
 dotnet build Karma.slnx -c Release -nologo -v q
 # The runner goes beside the tests, so that Karma's code finds its folders beside the program.
 cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/." tests/bin/Release/net48/
-# As Karma's App.config: a failing LR meter thread (a race inside Mono) ends that thread only.
+# A failing marquee thread in the library tests (a race inside Mono) ends that thread only.
 sed -i 's#<runtime>#<runtime><legacyUnhandledExceptionPolicy enabled="1" />#' tests/bin/Release/net48/xunit.console.exe.config
 export MONO_IOMAP=all
 export LD_PRELOAD="$PWD/tests/bin/Release/net48/libmonofix.so"

@@ -75,19 +75,18 @@ Public Class LRMeterTests
         Using owner As New Form, meter As New LRMeter
             owner.Controls.Add(meter)
             owner.Show()
-            Dim host As HostForm = DirectCast(FieldOf(meter, "MarqueeControl"), HostForm)
+            ' Under Mono the meter runs on the owner's thread (see LRMeter.CreateLRMeterControl).
+            Dim control As LRMeterControl = DirectCast(FieldOf(meter, "MarqueeControl"), LRMeterControl)
             Try
                 meter.RefreshInterval = 10
                 meter.BassStream = stream
                 meter.MeterEnabled = True
                 Bass.BASS_ChannelPlay(stream, False)
-                Dim width As Func(Of Integer) = Function() CInt(host.Invoke(Function() host.HostedMeter.lblLeftMeter.Width))
-                Assert.True(PumpUntil(Function() width() > 0))
+                Assert.True(PumpUntil(Function() control.lblLeftMeter.Width > 0))
                 ' The half-second stream ends by itself and the bars go back to nothing.
-                Assert.True(PumpUntil(Function() width() = 0))
+                Assert.True(PumpUntil(Function() control.lblLeftMeter.Width = 0))
                 Assert.False(Bass.BASS_ChannelPlay(0, False))
             Finally
-                host.Invoke(Sub() host.Close())
                 Bass.BASS_StreamFree(stream)
             End Try
         End Using

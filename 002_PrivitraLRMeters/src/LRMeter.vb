@@ -186,7 +186,10 @@ Public Class LRMeter
     ''' uses both.
     ''' </summary>
     Private Sub CreateLRMeterControl()
-        If Me.IsDesignTime() Then
+        ' Mono's X11 driver lets the thread that reads an X event change the invalid areas of a
+        ' window that another thread draws, without a lock, and the program fails there: under
+        ' Mono the meter runs on the owner's thread, as at design time.
+        If Me.IsDesignTime() OrElse Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim LRMeterControlInstance As LRMeterControl = New LRMeterControl
             LRMeterControlInstance.SetProxy(proxy)
             MarqueeControl = LRMeterControlInstance
