@@ -46,6 +46,19 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
+    Public Sub AFadeInStartsSilentAndReachesTheVolume()
+        Dim song As String = NewFolder() & "Long.wav"
+        WriteWav(song, 5)
+        Dim player As clsLSPlayer = NewPlayer()
+        player.OpenFile(song)
+        player.ChannelVolume = 0.8F
+        player.Play(True, 1)
+        Assert.True(player.ChannelVolume < 0.1F)
+        Assert.True(PumpUntil(Function() player.ChannelVolume = 0.8F, 3000))
+        player.CloseFile()
+    End Sub
+
+    <Fact>
     Public Sub AnMp3WithItsCdgOpensAsKaraoke()
         Dim song As String = NewFolder() & "SC1001-01 - Artist - Title.mp3"
         WriteMp3(song, 2)

@@ -269,10 +269,11 @@ Partial Friend NotInheritable Class frmMain
 
         SetupSFXToolTips()
 
-        ' Only a master volume strictly between 0 and 1 is shown, scaled by 10. Example: 0.75
-        ' gives -7. Exactly 0 or 1 leaves the bar as it is.
+        ' Only a master volume strictly between 0 and 1 is shown, on the bar's scale of 100, as
+        ' usbMasterVolume_ValueChanged reads it. Example: 0.75 gives -75. Exactly 0 or 1 leaves
+        ' the bar as it is.
         If PlayerMain.MasterVolume > 0 And PlayerMain.MasterVolume < 1 Then
-            usbMasterVolume.Value = -Int(PlayerMain.MasterVolume * 10)
+            usbMasterVolume.Value = -Int(PlayerMain.MasterVolume * 100)
         End If
 
         cbViewEQ.Checked = My.Settings.ViewEQ

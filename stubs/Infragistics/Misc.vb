@@ -1,5 +1,6 @@
 ' Stand-in for Infragistics' UltraLabel (namespace Infragistics.Win.Misc): a Windows Forms label
-' that shows its Appearance's back and fore colour, font and text alignment.
+' that shows its Appearance's back and fore colour (a vertical or horizontal gradient to BackColor2),
+' font and text alignment.
 
 Namespace Infragistics.Win.Misc
 
@@ -36,6 +37,18 @@ Namespace Infragistics.Win.Misc
             Dim column As Integer = Array.IndexOf({"Left", "Center", "Right"}, look.TextHAlignAsString)
             TextAlign = CType(CInt(2 ^ (Math.Max(0, row) * 4 + Math.Max(0, column))), ContentAlignment)
             Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaintBackground(ByVal e As PaintEventArgs)
+            Dim look As Appearance = appearanceSlot.Value
+            Dim vertical As Boolean = look.BackGradientStyle = GradientStyle.Vertical
+            If look.BackColor2.IsEmpty OrElse Width < 1 OrElse Height < 1 OrElse Not (vertical OrElse look.BackGradientStyle = GradientStyle.Horizontal) Then
+                MyBase.OnPaintBackground(e)
+                Return
+            End If
+            Using brush As New Drawing2D.LinearGradientBrush(ClientRectangle, BackColor, look.BackColor2, If(vertical, 90.0F, 0.0F))
+                e.Graphics.FillRectangle(brush, ClientRectangle)
+            End Using
         End Sub
     End Class
 

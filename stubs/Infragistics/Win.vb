@@ -139,7 +139,19 @@ Namespace Infragistics.Win
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
+        Private backColor2Value As Color = Color.Empty
+
+        ''' <summary>The second colour of a gradient (BackGradientStyle) from BackColor.</summary>
         Public Property BackColor2() As Color
+            Get
+                Return backColor2Value
+            End Get
+            Set(ByVal value As Color)
+                backColor2Value = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
         Public Property AlphaLevel() As Short
         Public Property BackColorAlpha() As Alpha
         Public Property BackGradientAlignment() As GradientAlignment
