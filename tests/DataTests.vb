@@ -35,6 +35,16 @@ End Class
 Public Class DataTests
 
     <Fact>
+    Public Sub SavedSettingsReadBackAsTheyWereIncludingTheDefaults()
+        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
+        Dim before As Object() = settings.Properties.Cast(Of Configuration.SettingsProperty)().Select(Function(p) settings(p.Name)).ToArray()
+        settings.Volume = settings.Volume
+        settings.Save()
+        settings.Reload()
+        Assert.Equal(before, settings.Properties.Cast(Of Configuration.SettingsProperty)().Select(Function(p) settings(p.Name)).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SaveDataWritesTheThreeFilesAndReadDataReadsThemBackWithNullsFixed()
         Dim folder As String = NewFolder()
         Try
