@@ -5,15 +5,12 @@ cd "$(dirname "$0")"
 dotnet build Karma.slnx -c Release -nologo -v q
 # The runner goes beside the tests, so that Karma's code finds its folders beside the program.
 cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/." tests/bin/Release/net48/
-# A failing marquee thread in the library tests (a race inside Mono) ends that thread only.
-sed -i 's#<runtime>#<runtime><legacyUnhandledExceptionPolicy enabled="1" />#' tests/bin/Release/net48/xunit.console.exe.config
 export MONO_IOMAP=all
 export LD_PRELOAD="$PWD/tests/bin/Release/net48/libmonofix.so"
 # Karma keeps its data in the home folder: the tests get a new one.
 export HOME="$(mktemp -d)"
-# Karma's second-thread windows (LR meter, marquee) can make Mono crash or wait while the process
-# ends, after every test has run: the results are read from the run's output, and a run that breaks
-# off before its end is run once more.
+# Mono can crash or wait while the process ends, after every test has run: the results are read
+# from the run's output, and a run that breaks off before its end is run once more.
 log=/tmp/karma-tests.log
 set +e
 for attempt in 1 2; do

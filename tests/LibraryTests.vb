@@ -23,26 +23,16 @@ Public Class MarqueeTests
     End Sub
 
     <Fact>
-    Public Sub ValuesReachTheMarqueeOnItsOwnThread()
+    Public Sub ValuesReachTheHostedMarquee()
         Using owner As New Form, marquee As New Marquee
             owner.Controls.Add(marquee)
             owner.Show()
-            Dim host As ThreadedMarqueeHostForm = DirectCast(FieldOf(marquee, "MarqueeControl"), ThreadedMarqueeHostForm)
-            Try
-                marquee.Text = "Next: Alice"
-                marquee.ForeColor = Color.Yellow
-                Dim seen As String = Nothing, seenColor As Color, hostThread As Integer
-                host.Invoke(Sub()
-                                seen = host.HostedMarquee.Text
-                                seenColor = host.HostedMarquee.ForeColor
-                                hostThread = Threading.Thread.CurrentThread.ManagedThreadId
-                            End Sub)
-                Assert.Equal("Next: Alice", seen)
-                Assert.Equal(Color.Yellow.ToArgb(), seenColor.ToArgb())
-                Assert.NotEqual(Threading.Thread.CurrentThread.ManagedThreadId, hostThread)
-            Finally
-                host.Invoke(Sub() host.Close())
-            End Try
+            ' Under Mono the marquee runs on the owner's thread (see Marquee.CreateMarqueeControl).
+            Dim control As MarqueeControl = DirectCast(FieldOf(marquee, "MarqueeControl"), MarqueeControl)
+            marquee.Text = "Next: Alice"
+            marquee.ForeColor = Color.Yellow
+            Assert.Equal("Next: Alice", control.Text)
+            Assert.Equal(Color.Yellow.ToArgb(), control.ForeColor.ToArgb())
         End Using
     End Sub
 

@@ -172,7 +172,10 @@ Public Class Marquee
     End Function
     Private Sub CreateMarqueeControl()
 
-        If Me.IsDesignTime Then
+        ' Mono's X11 driver lets the thread that reads an X event change the invalid areas of a
+        ' window that another thread draws, without a lock, and the program fails there: under
+        ' Mono the marquee runs on the owner's thread, as at design time.
+        If Me.IsDesignTime OrElse Type.GetType("Mono.Runtime") IsNot Nothing Then
 
             Dim designMarquee As New MarqueeControl()
             designMarquee.SetProxy(proxy)
