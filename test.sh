@@ -1,5 +1,6 @@
 #!/bin/bash
-# Builds every project of Karma.slnx and runs the tests under Mono and Xvfb.
+# Builds every project of Karma.slnx and runs the tests under Mono and Xvfb, on two screens (Video 2
+# needs a second one).
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build Karma.slnx -c Release -nologo -v q
@@ -14,7 +15,7 @@ export HOME="$(mktemp -d)"
 log=/tmp/karma-tests.log
 set +e
 for attempt in 1 2; do
-    setsid timeout 1200 xvfb-run -a -s "-screen 0 1280x1024x24" mono tests/bin/Release/net48/xunit.console.exe tests/bin/Release/net48/Tests.dll -noshadow -noappdomain -parallel none -verbose > "$log" 2>&1 &
+    setsid timeout 1200 xvfb-run -a -s "+xinerama -screen 0 1280x1024x24 -screen 1 1024x768x24" mono tests/bin/Release/net48/xunit.console.exe tests/bin/Release/net48/Tests.dll -noshadow -noappdomain -parallel none -verbose > "$log" 2>&1 &
     runner=$!
     while kill -0 $runner 2>/dev/null && ! grep -q 'Finished: *Tests' "$log"; do sleep 1; done
     for i in $(seq 30); do kill -0 $runner 2>/dev/null && ! grep -q 'EXECUTION SUMMARY' "$log" && sleep 1; done

@@ -238,6 +238,7 @@ Partial Class frmVideo
         Me.Controls.Add(Me.panelVideo)
         Me.Controls.Add(Me.ScrollerMain)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.KeyPreview = True
         Me.MaximizeBox = False
