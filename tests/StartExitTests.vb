@@ -1,0 +1,161 @@
+Imports Xunit
+Imports Karma
+
+''' <summary>Exit, the version check, help and about, the licence check, remote and receiver mode, and the data files.</summary>
+<Collection("Karma")>
+Public Class StartExitTests
+    Implements IDisposable
+
+    Private ReadOnly karmaProgram As KarmaProgram
+    Private ReadOnly main As frmMain
+    Private ReadOnly settings As Karma.My.MySettings = Karma.My.MySettings.Default
+
+    Public Sub New(ByVal karmaProgram As KarmaProgram)
+        Me.karmaProgram = karmaProgram
+        main = karmaProgram.Main
+        ds_Show.dtPlayList.Clear()
+        ds_Show.dtRotation.Clear()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        RemoteMode = RemoteModes.None
+        main.timerCommandsCheck.Enabled = False
+        main.Player1.CloseFile()
+        main.Player2.CloseFile()
+        ds_Show.dtPlayList.Clear()
+        ds_Show.dtRotation.Clear()
+    End Sub
+
+    Private Function Closing() As FormClosingEventArgs
+        Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        main.GetType().GetMethod("frmMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, New Object() {main, e})
+        Return e
+    End Function
+
+    <Fact>
+    Public Sub WithTheConfirmationOnExitAsksAndNoKeepsTheProgramOpen()
+        settings.ConfirmAppExit = True
+        Try
+            Dim asked As String = Nothing
+            WhenShown(Function(f) f.Text = "Confirmation", Sub(f)
+                                                                asked = f.Text
+                                                                ClickButton(f, "No")
+                                                            End Sub)
+            Assert.True(Closing().Cancel)
+            Assert.Equal("Confirmation", asked)
+        Finally
+            settings.ConfirmAppExit = False
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheVersionCheckFindsNoServiceHereAndOffersNothing()
+        Dim offered As Boolean
+        WhenShown(Function(f) f.Text = "Version Check", Sub(f)
+                                                             offered = True
+                                                             f.Close()
+                                                         End Sub)
+        Dim clock As Stopwatch = Stopwatch.StartNew()
+        VersionCheck()
+        PumpUntil(Function() offered, 500)
+        Assert.False(offered)
+        Assert.InRange(clock.ElapsedMilliseconds, 0, 5000)
+    End Sub
+
+    <Fact>
+    Public Sub HelpIsBesideTheProgramAndTheAboutBoxShowsTheTrialAndScrollsTheCredits()
+        Assert.True(IO.File.Exists(Application.StartupPath & "\help\index.htm"))
+        Using about As New frmAbout
+            about.Show()
+            Dim start As Integer = about.lblCredits.Top
+            Assert.Equal("Trial Mode", about.lblLicensee.Text)
+            Assert.Equal(Color.Red, about.lblLicensee.ForeColor)
+            Assert.StartsWith("version ", about.lblVersion.Text)
+            Assert.True(PumpUntil(Function() about.lblCredits.Top < start))
+            about.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ATamperedKeyFileIsRefusedAndRemoved()
+        Dim keyFile As String = KeyFilePath
+        Try
+            KeyFilePath = NewFolder() & "KARMA_License.txt"
+            IO.File.WriteAllText(KeyFilePath, """Someone"",123456789,1,638000000000000000,2" & vbCrLf)
+            KeyCheckV3()
+            Assert.False(Licensed)
+            Assert.Equal("Trial Mode", LicensedTo)
+            Assert.False(IO.File.Exists(KeyFilePath))
+        Finally
+            KeyFilePath = keyFile
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TheRemoteModeDialogMakesAReceiverThatPollsAndNoneStopsIt()
+        WhenShown(Function(f) TypeOf f Is frmRemoteMode, Sub(f)
+                                                              DirectCast(f, frmRemoteMode).rbReceiver.Checked = True
+                                                              DirectCast(f, frmRemoteMode).cmdOK.PerformClick()
+                                                          End Sub)
+        Karma.My.MyProject.Forms.frmRemoteMode.ShowDialog(main)
+        Assert.False(Cancelled)
+        main.SetRemoteMode()
+        Assert.Equal(RemoteModes.Receiver, RemoteMode)
+        Assert.True(main.timerCommandsCheck.Enabled)
+        Assert.Equal(250, main.timerCommandsCheck.Interval)
+
+        WhenShown(Function(f) TypeOf f Is frmRemoteMode, Sub(f)
+                                                              DirectCast(f, frmRemoteMode).rbNone.Checked = True
+                                                              DirectCast(f, frmRemoteMode).cmdOK.PerformClick()
+                                                          End Sub)
+        Karma.My.MyProject.Forms.frmRemoteMode.ShowDialog(main)
+        main.SetRemoteMode()
+        Assert.False(main.timerCommandsCheck.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub AReceiverCarriesOutWhatTheRemoteSendsAndRereadsItsShowData()
+        Dim song As String = NewFolder() & "Tune.wav"
+        WriteWav(song, 5)
+        ds_Show.dtPlayList.AdddtPlayListRow(1, "", song, "Tune", "Band", "", 5, "00:05", False, 0, 0, 0, 0)
+        main.ReCalcPlayListPlaces()
+
+        ' The remote's Next Song is only sent; its show data is saved with a note to reread it.
+        RemoteMode = RemoteModes.Remote
+        main.cmdNextSong_MouseDown(Nothing, Nothing)
+        Assert.False(main.PlayerMain.IsPlaying)
+        Assert.Equal("cmdNextSong_MouseDown", IO.File.ReadAllText(RemoteToReceiverFilePath))
+
+        RemoteMode = RemoteModes.Receiver
+        CommandsCheck()
+        Assert.True(main.PlayerMain.IsPlaying)
+        Assert.Equal("Tune", CurrentSong.Title)
+        Assert.False(IO.File.Exists(RemoteToReceiverFilePath))
+
+        RemoteMode = RemoteModes.Remote
+        ds_Show.dtPlayList.AdddtPlayListRow(1, "", song, "Encore", "Band", "", 5, "00:05", False, 0, 0, 0, 0)
+        SaveShowData()
+        Assert.Equal("ReadDataShow", IO.File.ReadAllText(RemoteToReceiverFilePath))
+        ds_Show.dtPlayList.Clear()
+        ds_Show.AcceptChanges()
+        RemoteMode = RemoteModes.Receiver
+        CommandsCheck()
+        Assert.Equal({"Encore"}, ColumnValues(main.ugPlaylist, "Title"))
+    End Sub
+
+    <Fact>
+    Public Sub TheDataFilesAreWrittenOnlyWhenTheirDataChanged()
+        SaveData()
+        Dim written As Date = IO.File.GetLastWriteTimeUtc(DataShowFilePath)
+        Threading.Thread.Sleep(1100)
+        SaveData()
+        Assert.Equal(written, IO.File.GetLastWriteTimeUtc(DataShowFilePath))
+        ds_Show.dtRotation.AdddtRotationRow(1, "Ann", 0, 0, False, "")
+        SaveData()
+        Assert.True(IO.File.GetLastWriteTimeUtc(DataShowFilePath) > written)
+        ds_Show.Clear()
+        ReadShowData()
+        Assert.Equal("Ann", ds_Show.dtRotation(0).Singer)
+    End Sub
+
+End Class
