@@ -63,8 +63,18 @@ Public Class StartExitTests
     End Sub
 
     <Fact>
-    Public Sub HelpIsBesideTheProgramAndTheAboutBoxShowsTheTrialAndScrollsTheCredits()
-        Assert.True(IO.File.Exists(Application.StartupPath & "\help\index.htm"))
+    Public Sub HelpOpensThePageBesideTheProgramAndTheAboutBoxShowsTheTrialAndScrollsTheCredits()
+        ' The desktop's opener hands the page to the browser named in BROWSER: here a script that notes it.
+        Dim folder As String = NewFolder()
+        IO.File.WriteAllText(folder & "browser", "#!/bin/sh" & vbLf & "echo ""$1"" > '" & folder & "opened'" & vbLf)
+        Process.Start("chmod", "+x '" & folder & "browser'").WaitForExit()
+        Environment.SetEnvironmentVariable("BROWSER", folder & "browser")
+        main.MenuHelp.PerformClick()
+        Assert.True(PumpUntil(Function() IO.File.Exists(folder & "opened"), 5000))
+        Dim page As String = IO.File.ReadAllText(folder & "opened").Trim()
+        Assert.EndsWith("help/index.htm", page)
+        Assert.Contains("Karma Help", IO.File.ReadAllText(page))
+
         Using about As New frmAbout
             about.Show()
             Dim start As Integer = about.lblCredits.Top

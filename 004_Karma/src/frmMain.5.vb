@@ -488,7 +488,12 @@ Partial Friend NotInheritable Class frmMain
     End Sub
 
     Private Sub MenuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelp.Click
-        Process.Start(Application.StartupPath & "\help\index.htm")
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Process.Start(Application.StartupPath & "\help\index.htm")
+        Else
+            ' Mono opens no document by itself: the desktop's opener is given the page.
+            Process.Start("xdg-open", IO.Path.Combine(Application.StartupPath, "help", "index.htm"))
+        End If
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click
