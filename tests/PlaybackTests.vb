@@ -24,32 +24,6 @@ Public Class PlaybackTests
         main.ShowRotation()
     End Sub
 
-    Private Shared Function Song(ByVal title As String, ByVal seconds As Double) As String
-        Dim path As String = NewFolder() & title & ".wav"
-        WriteWav(path, seconds)
-        Return path
-    End Function
-
-    Private Sub Queue(ByVal singer As String, ByVal path As String, Optional ByVal autoPlay As Boolean = False, Optional ByVal endPoint As Double = 0)
-        Dim title As String = IO.Path.GetFileNameWithoutExtension(path)
-        ds_Show.dtPlayList.AdddtPlayListRow(ds_Show.dtPlayList.Rows.Count + 1, singer, path, title, "Band", "D1", 5, "00:05", autoPlay, 0, 0, 0, endPoint)
-        main.ReCalcPlayListPlaces()
-    End Sub
-
-    ''' <summary>Loads a song as Next Song does and starts it.</summary>
-    Private Sub Play(ByVal path As String, Optional ByVal singer As String = "")
-        Queue(singer, path)
-        main.cmdNextSong_MouseDown(Nothing, Nothing)
-        Assert.True(main.PlayerMain.IsPlaying)
-    End Sub
-
-    Private Shared Function KaraokeSong() As String
-        Dim karaoke As String = NewFolder() & "SC1-01 - Band - Sing.mp3"
-        WriteMp3(karaoke, 12)
-        IO.File.WriteAllBytes(IO.Path.ChangeExtension(karaoke, ".cdg"), New Byte(2399) {})
-        Return karaoke
-    End Function
-
     Private Function SingerRow(ByVal singer As String) As dsShow.dtRotationRow
         Return ds_Show.dtRotation.Cast(Of dsShow.dtRotationRow)().First(Function(r) r.Singer = singer)
     End Function
@@ -58,8 +32,8 @@ Public Class PlaybackTests
     Public Sub NextSongPlaysTheFirstRowCountsTheSongAndMovesUpNextOn()
         main.AddSingerToRotation("Ann")
         main.AddSingerToRotation("Ben")
-        Queue("Ann", Song("Ann Song", 5))
-        Queue("Ben", Song("Ben Song", 5))
+        QueueSong(main, "Ann", NewSong("Ann Song", 5))
+        QueueSong(main, "Ben", NewSong("Ben Song", 5))
         main.cmdNextSong_MouseDown(Nothing, Nothing)
         Assert.True(main.PlayerMain.IsPlaying)
         Assert.Equal("Now Playing:  Ann singing ""Ann Song"" by ""Band""", main.ulNowPlayingPanel.Text)
@@ -79,8 +53,8 @@ Public Class PlaybackTests
     <Fact>
     Public Sub NextSingerSkipsTheSingerlessSongsAhead()
         main.AddSingerToRotation("Ann")
-        Queue("", Song("Filler", 5))
-        Queue("Ann", Song("Ann Song", 5))
+        QueueSong(main, "", NewSong("Filler", 5))
+        QueueSong(main, "Ann", NewSong("Ann Song", 5))
         main.cmdNextSinger_MouseDown(Nothing, Nothing)
         Assert.Equal("Ann Song", CurrentSong.Title)
         Assert.Equal({"Filler"}, ColumnValues(main.ugPlaylist, "Title"))
@@ -92,19 +66,19 @@ Public Class PlaybackTests
         Try
             ' Within the cross-fade time of the end, the monitor tick starts the next row.
             Karma.My.MySettings.Default.CrossFadeTime = 1
-            Queue("", Song("One", 1.5), True)
-            Queue("", Song("Two", 1.2), True)
+            QueueSong(main, "", NewSong("One", 1.5), True)
+            QueueSong(main, "", NewSong("Two", 1.2), True)
             main.cmdNextSong_MouseDown(Nothing, Nothing)
             Assert.True(PumpUntil(Function() CurrentSong.Title = "Two"))
             Assert.True(main.PlayerMain.IsPlaying)
 
             ' Without a cross-fade, the song's end starts it.
             Karma.My.MySettings.Default.CrossFadeTime = 0
-            Queue("", Song("Three", 1), True)
+            QueueSong(main, "", NewSong("Three", 1), True)
             Assert.True(PumpUntil(Function() CurrentSong.Title = "Three"))
 
             ' A row that is not auto-played waits; a song's end point stops it there.
-            Queue("", Song("Four", 5))
+            QueueSong(main, "", NewSong("Four", 5))
             Assert.True(PumpUntil(Function() Not main.PlayerMain.IsPlaying))
             Assert.Equal("Three", CurrentSong.Title)
             main.cmdNextSong_MouseDown(Nothing, Nothing)
@@ -118,7 +92,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub PlayPausesAndResumesAndPlayFromTheTopStartsAtTheStartPoint()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         main.frmMain_KeyDown(main, New KeyEventArgs(Keys.F8))
         Assert.False(main.PlayerMain.IsPlaying)
         Assert.False(main.LRMeterMain.MeterEnabled)
@@ -136,7 +110,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub StopFadesOutQuicklyAndFadeStopTakesTheCrossFadeTime()
-        Play(Song("Tune", 10))
+        PlayNext(main, NewSong("Tune", 10))
         main.cmdStop_MouseDown(Nothing, Nothing)
         Assert.True(PumpUntil(Function() Not main.PlayerMain.IsPlaying, 1000))
         Assert.False(main.panelCDG.Visible)
@@ -159,7 +133,7 @@ Public Class PlaybackTests
     <Fact>
     Public Sub VolumeStepsMuteAndFillerVolumeSetTheChannelVolume()
         main.AddSingerToRotation("Ann")
-        Play(Song("Tune", 5), "Ann")
+        PlayNext(main, NewSong("Tune", 5), "Ann")
         main.lblVolumeLevel_Click(Nothing, Nothing)
         main.frmMain_KeyDown(main, New KeyEventArgs(Keys.F3))
         Assert.Equal("9", main.lblVolumeLevel.Text)
@@ -176,7 +150,7 @@ Public Class PlaybackTests
         ' A singerless song plays at the filler volume's share of the level.
         Dim filler As Integer = Karma.My.MySettings.Default.FillerVolume
         Try
-            Play(Song("Filler", 5))
+            PlayNext(main, NewSong("Filler", 5))
             main.usbFillerVolume.Value = -50
             Assert.Equal(0.5F, main.PlayerMain.ChannelVolume, 3)
         Finally
@@ -204,7 +178,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub PitchStepsBetweenMinusAndPlusFourAndTheLabelResetsIt()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         For i As Integer = 1 To 6
             main.cmdPitchUp_MouseDown(Nothing, Nothing)
         Next
@@ -222,7 +196,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TempoFollowsTheSliderSnapsToZeroNearItAndResyncsTheLyricsMoreOften()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         main.usbTempo.Value = -10
         Assert.Equal(10.0F, main.PlayerMain.Tempo)
         Assert.Equal(250, main.timerCDGSynch.Interval)
@@ -234,11 +208,11 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TheLyricOffsetStepsAQuarterSecondWithinTwoForKaraokeOnly()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         main.cmdCDGTimingUp_MouseDown(Nothing, Nothing)
         Assert.Equal("NA", main.lblCDGTimingLevel.Text)
 
-        Play(KaraokeSong())
+        PlayNext(main, NewKaraokeSong())
         Assert.Equal("0", main.lblCDGTimingLevel.Text)
         Assert.True(main.timerCDGSynch.Enabled)
         For i As Integer = 1 To 10
@@ -256,12 +230,12 @@ Public Class PlaybackTests
         Dim engine As Integer = Karma.My.MySettings.Default.CDGengine
         Try
             Karma.My.MySettings.Default.CDGengine = 1
-            Play(KaraokeSong())
+            PlayNext(main, NewKaraokeSong())
             main.PlayerMain.PositionFraction = 0.5
             Assert.InRange(main.PlayerMain.PPCDG1.PlayingPos, 5.9, 6.3)
 
             Karma.My.MySettings.Default.CDGengine = 2
-            Play(KaraokeSong())
+            PlayNext(main, NewKaraokeSong())
             Assert.Equal(2, main.PlayerMain.CDGengine)
             Assert.NotEqual(0, CInt(FieldOf(main.PlayerMain, "KCDG1DLLHandle")))
             Assert.True(main.PlayerMain.IsPlaying)
@@ -272,7 +246,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TheMultiplexButtonsSendOneChannelToBothOutputs()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         main.rbMPXRight.Checked = True
         Dim mix As New AddOn.Fx.BASS_BFX_MIX()
         Assert.True(Bass.BASS_FXGetParameters(CInt(FieldOf(main.PlayerMain, "StreamMixFX")), mix))
@@ -283,7 +257,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub ThePositionBarSeeksSetsTheEndPointAndTheClockShowsElapsedOrRemaining()
-        Play(Song("Tune", 10))
+        PlayNext(main, NewSong("Tune", 10))
         Assert.NotNull(main.pbSongPosition.Image)
         Dim width As Integer = main.panelSongPosition.Width
         Raise(main.pbSongPosition, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, width \ 2, 5, 0))
@@ -302,7 +276,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TheLevelMeterShowsThePlayingSong()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         Assert.Equal(main.PlayerMain.Stream, main.LRMeterMain.BassStream)
         Dim control As Privitra.LRMeters.LRMeterControl = DirectCast(FieldOf(main.LRMeterMain, "MarqueeControl"), Privitra.LRMeters.LRMeterControl)
         Assert.True(PumpUntil(Function() control.lblLeftMeter.Width > 0))
@@ -312,7 +286,7 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TheNowPlayingDialogListsTheVersionsAndPlaysTheOneChosen()
-        Dim first As String = Song("Tune", 5), second As String = Song("Tune", 6)
+        Dim first As String = NewSong("Tune", 5), second As String = NewSong("Tune", 6)
         ds_Media.Media.Clear()
         For Each version In {New With {.Path = first, .Disc = "D1"}, New With {.Path = second, .Disc = "D2"}}
             Dim row = ds_Media.Media.NewMediaRow()
@@ -320,7 +294,7 @@ Public Class PlaybackTests
             ds_Media.Media.AddMediaRow(row)
         Next
         Try
-            Play(first)
+            PlayNext(main, first)
             Dim versions As String = Nothing
             WhenShown(Function(f) TypeOf f Is frmNowPlaying, Sub(f)
                                                                    Dim dialog As frmNowPlaying = DirectCast(f, frmNowPlaying)
@@ -341,8 +315,8 @@ Public Class PlaybackTests
 
     <Fact>
     Public Sub TheNowPlayingSongIsSavedAndComesBackLoadedAtItsStartPoint()
-        Dim path As String = Song("Tune", 5)
-        Play(path)
+        Dim path As String = NewSong("Tune", 5)
+        PlayNext(main, path)
         Assert.Equal(path, ds_Show.dtNowPlaying(0).Path)
         ds_Show.dtNowPlaying(0).StartPoint = 1.5
         main.PlayerMain.CloseFile()

@@ -97,4 +97,33 @@ Module UI
         Return Enumerable.Range(0, grid.Rows.Count).Select(Function(i) CStr(grid.Rows(i).Cells(key).Value)).ToArray()
     End Function
 
+    ''' <summary>A tone of the given length as "title.wav" in a new folder.</summary>
+    Function NewSong(ByVal title As String, ByVal seconds As Double) As String
+        Dim path As String = NewFolder() & title & ".wav"
+        WriteWav(path, seconds)
+        Return path
+    End Function
+
+    ''' <summary>A twelve-second MP3 with its CD+G lyrics beside it, in a new folder.</summary>
+    Function NewKaraokeSong() As String
+        Dim karaoke As String = NewFolder() & "SC1-01 - Band - Sing.mp3"
+        WriteMp3(karaoke, 12)
+        IO.File.WriteAllBytes(IO.Path.ChangeExtension(karaoke, ".cdg"), New Byte(2399) {})
+        Return karaoke
+    End Function
+
+    ''' <summary>Queues a song last on the playlist, titled by its file name, by "Band".</summary>
+    Sub QueueSong(ByVal main As Karma.frmMain, ByVal singer As String, ByVal path As String, Optional ByVal autoPlay As Boolean = False, Optional ByVal endPoint As Double = 0)
+        Karma.ds_Show.dtPlayList.AdddtPlayListRow(Karma.ds_Show.dtPlayList.Rows.Count + 1, singer, path, IO.Path.GetFileNameWithoutExtension(path), "Band", "D1", 5, "00:05", autoPlay, 0, 0, 0, endPoint)
+        main.ReCalcPlayListPlaces()
+    End Sub
+
+    ''' <summary>Queues a song and starts it with Next Song.</summary>
+    Sub PlayNext(ByVal main As Karma.frmMain, ByVal path As String, Optional ByVal singer As String = "")
+        QueueSong(main, singer, path)
+        main.cmdNextSong_MouseDown(Nothing, Nothing)
+        Xunit.Assert.True(main.PlayerMain.IsPlaying)
+    End Sub
+
+
 End Module

@@ -33,19 +33,6 @@ Public Class VideoAndEffectsTests
         main.ShowRotation()
     End Sub
 
-    Private Shared Function Song(ByVal title As String, ByVal seconds As Double) As String
-        Dim path As String = NewFolder() & title & ".wav"
-        WriteWav(path, seconds)
-        Return path
-    End Function
-
-    Private Sub Play(ByVal path As String, Optional ByVal singer As String = "")
-        ds_Show.dtPlayList.AdddtPlayListRow(1, singer, path, IO.Path.GetFileNameWithoutExtension(path), "Band", "", 5, "00:05", False, 0, 0, 0, 0)
-        main.ReCalcPlayListPlaces()
-        main.cmdNextSong_MouseDown(Nothing, Nothing)
-        Assert.True(main.PlayerMain.IsPlaying)
-    End Sub
-
     Private Shared Function Gain(ByVal player As clsLSPlayer, ByVal band As Integer) As Single
         Dim eq As New AddOn.Fx.BASS_BFX_PEAKEQ With {.lBand = band}
         Assert.True(Bass.BASS_FXGetParameters(player.StreamEQ, eq))
@@ -54,12 +41,12 @@ Public Class VideoAndEffectsTests
 
     <Fact>
     Public Sub TheEqualiserSlidersSetTheBandsOfThisSongAndTheNextTheLabelResetsOneAndOffFlattensAll()
-        Play(Song("One", 5))
+        PlayNext(main, NewSong("One", 5))
         main.usbEQ03.Value = -6
         Assert.Equal(6.0F, Gain(main.PlayerMain, 3))
         Assert.Equal(6, settings.EQB03)
         main.usbEQ10.Value = 4
-        Play(Song("Two", 5))
+        PlayNext(main, NewSong("Two", 5))
         Assert.Equal(6.0F, Gain(main.PlayerMain, 3))
         Assert.Equal(-4.0F, Gain(main.PlayerMain, 10))
 
@@ -90,13 +77,13 @@ Public Class VideoAndEffectsTests
 
     <Fact>
     Public Sub ASoundEffectPlaysItsFileOverTheSongAndItsTooltipNamesIt()
-        Dim effect As String = Song("Applause", 1)
+        Dim effect As String = NewSong("Applause", 1)
         Dim saved As String = settings.SFXpath2
         Try
             settings.SFXpath2 = effect
             main.SetupSFXToolTips()
             Assert.Equal("Applause", main.ToolTip1.GetToolTip(main.cmdSFX2))
-            Play(Song("Tune", 5))
+            PlayNext(main, NewSong("Tune", 5))
             Raise(main.cmdSFX2, "OnClick", EventArgs.Empty)
             Assert.True(main.PlayerSFX.IsPlaying)
             Assert.Equal(effect, main.PlayerSFX.Path)
@@ -110,7 +97,7 @@ Public Class VideoAndEffectsTests
 
     <Fact>
     Public Sub Video1GoesFullScreenOnADoubleClickAndBackOnEscape()
-        Play(Song("Tune", 5))
+        PlayNext(main, NewSong("Tune", 5))
         Raise(main.panelVideo, "OnDoubleClick", EventArgs.Empty)
         Assert.True(main.Video1FullScreen)
         Assert.True(main.frmVideo1.Visible)
@@ -138,11 +125,8 @@ Public Class VideoAndEffectsTests
         Assert.Equal("Ben's Song", main.frmVideo2.lblSong2.Text)
 
         ' A karaoke song hides the board while it plays.
-        Dim karaoke As String = NewFolder() & "SC1-01 - Band - Sing.mp3"
-        WriteMp3(karaoke, 5)
-        IO.File.WriteAllBytes(IO.Path.ChangeExtension(karaoke, ".cdg"), New Byte(2399) {})
         ds_Show.dtPlayList.Clear()
-        Play(karaoke, "Ann")
+        PlayNext(main, NewKaraokeSong(), "Ann")
         Assert.False(main.frmVideo2.tlpanelNextSingers.Visible)
         Assert.True(main.frmVideo2.panelCDG.Visible)
         main.cmdStop_MouseDown(Nothing, Nothing)
@@ -162,7 +146,7 @@ Public Class VideoAndEffectsTests
             main.AddSingerToRotation("Ann")
             main.cbViewVideo2.Checked = True
             main.cbViewScroller.Checked = True
-            Play(Song("Tune", 5), "Ann")
+            PlayNext(main, NewSong("Tune", 5), "Ann")
             main.frmVideo2.AssembleScrollerText()
             Dim text As String = main.frmVideo2.ScrollerMain.ScrollText
             Assert.True(main.frmVideo2.ScrollerMain.Visible)
