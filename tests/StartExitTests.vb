@@ -113,6 +113,7 @@ Public Class StartExitTests
         Assert.Equal(RemoteModes.Receiver, RemoteMode)
         Assert.True(main.timerCommandsCheck.Enabled)
         Assert.Equal(250, main.timerCommandsCheck.Interval)
+        Assert.Equal("", ReadLastBootPhase())
 
         WhenShown(Function(f) TypeOf f Is frmRemoteMode, Sub(f)
                                                               DirectCast(f, frmRemoteMode).rbNone.Checked = True

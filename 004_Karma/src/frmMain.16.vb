@@ -160,6 +160,8 @@ Partial Friend NotInheritable Class frmMain
 
         LoadGrids()
         LoadPreviousNowPlayingSong()
+        ' As at the end of a start: the grids loaded, so the next start keeps the show data.
+        DeleteBootLog()
 
         frmSplash.Hide()
 

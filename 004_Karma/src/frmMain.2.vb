@@ -314,7 +314,7 @@ Partial Friend NotInheritable Class frmMain
         Me.MenuRemoteControl.Name = "MenuRemoteControl"
         Me.MenuRemoteControl.Size = New System.Drawing.Size(194, 38)
         Me.MenuRemoteControl.Text = "Remote Control"
-        Me.MenuRemoteControl.Visible = False
+        Me.MenuRemoteControl.Visible = True
         '
         'ToolStripSeparator11
         '

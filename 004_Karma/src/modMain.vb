@@ -281,6 +281,9 @@ Module modMain
                 KarmaDataFolderPath = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Karma Data\"
             Case RemoteModes.Remote
                 KarmaDataFolderPath = My.Settings.RemoteKarmaDataFolderPath
+                ' Under Mono a \\ path is a folder of this machine (a mounted share), which the XML
+                ' readers would take for a network host: it is used from its root instead.
+                If Type.GetType("Mono.Runtime") IsNot Nothing Then KarmaDataFolderPath = Mid(KarmaDataFolderPath, 2)
         End Select
         BadFilesFolderPath = KarmaDataFolderPath & "Bad Files\"
         DataSingerHistoryFolderPath = KarmaDataFolderPath & "Singer History\"
