@@ -47,6 +47,7 @@ Public Class DataTests
     <Fact>
     Public Sub SaveDataWritesTheThreeFilesAndReadDataReadsThemBackWithNullsFixed()
         Dim folder As String = NewFolder()
+        Dim before As DataSet() = {ds_Main.Copy(), ds_Media.Copy(), ds_Show.Copy()}
         Try
             DataMainFilePath = folder & "DataMain.xml"
             DataMediaFilePath = folder & "DataMedia.xml"
@@ -81,8 +82,11 @@ Public Class DataTests
             Assert.True(back.AP)
             Assert.Equal("Up Next", ds_Show.dtRotation(0).Status)
         Finally
+            ' The program's data goes back to what it held, not to what its files hold.
             SetFolderPaths()
-            ReadData()
+            ds_Main.Clear() : ds_Main.Merge(before(0))
+            ds_Media.Clear() : ds_Media.Merge(before(1))
+            ds_Show.Clear() : ds_Show.Merge(before(2))
         End Try
     End Sub
 

@@ -167,6 +167,8 @@ Public Class StartExitTests
         ds_Show.Clear()
         ReadShowData()
         Assert.Equal("Ann", ds_Show.dtRotation(0).Singer)
+        ds_Show.dtRotation(0).Delete()
+        SaveData()
     End Sub
 
 End Class
