@@ -7,7 +7,6 @@ dotnet build Karma.slnx -c Release -nologo -v q
 # The runner goes beside the tests, so that Karma's code finds its folders beside the program.
 cp -r "$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')/xunit.runner.console/2.9.3/tools/net48/." tests/bin/Release/net48/
 export MONO_IOMAP=all
-export LD_PRELOAD="$PWD/tests/bin/Release/net48/libmonofix.so"
 # Karma keeps its data in the home folder: the tests get a new one.
 export HOME="$(mktemp -d)"
 # Mono can crash or wait while the process ends, after every test has run: the results are read

@@ -4,6 +4,4 @@
 here="$(cd "$(dirname "$0")" && pwd)"
 program="$here/src/bin/${CONFIGURATION:-Release}/net48"
 export MONO_IOMAP=all
-# See stubs/monofix: keeps Mono's scrolling from waiting for ever.
-export LD_PRELOAD="$program/libmonofix.so${LD_PRELOAD:+:$LD_PRELOAD}"
 exec mono "$program/Karma.exe" "$@"
