@@ -26,7 +26,7 @@ Public Class KarmaProgram
             .Invoke(Main, New Object() {Main, New FormClosingEventArgs(CloseReason.UserClosing, False)})
     End Sub
 
-    ''' <summary>Forms that run on threads of their own (the LR meter's and the marquee's, but under Mono) are closed.</summary>
+    ''' <summary>Forms that run on threads of their own (the LR meter's and the marquee's, except under Mono) are closed.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each other As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If other.InvokeRequired Then other.Invoke(Sub() other.Close())
