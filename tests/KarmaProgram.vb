@@ -6,7 +6,6 @@ Imports Karma
 ''' default instance is shown, which runs the whole start-up (frmMain_Load).
 ''' </summary>
 Public Class KarmaProgram
-    Implements IDisposable
 
     Public Sub New()
         Dim main As Form = Karma.My.MyProject.Forms.frmMain
@@ -20,18 +19,15 @@ Public Class KarmaProgram
         End Get
     End Property
 
-    ''' <summary>Runs what closing the window runs, without its FormClosed, which ends the process.</summary>
-    Friend Sub SaveAsOnClose()
-        Main.GetType().GetMethod("frmMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(Main, New Object() {Main, New FormClosingEventArgs(CloseReason.UserClosing, False)})
-    End Sub
-
-    ''' <summary>Forms that run on threads of their own (the LR meter's and the marquee's, except under Mono) are closed.</summary>
-    Public Sub Dispose() Implements IDisposable.Dispose
-        For Each other As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If other.InvokeRequired Then other.Invoke(Sub() other.Close())
-        Next
-    End Sub
+    ''' <summary>
+    ''' Runs what closing the window runs, without its FormClosed, which ends the process; the
+    ''' event's arguments tell whether the close was cancelled.
+    ''' </summary>
+    Friend Function SaveAsOnClose() As FormClosingEventArgs
+        Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
+        Main.GetType().GetMethod("frmMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, New Object() {Main, e})
+        Return e
+    End Function
 
 End Class
 

@@ -26,12 +26,6 @@ Public Class StartExitTests
         ds_Show.dtRotation.Clear()
     End Sub
 
-    Private Function Closing() As FormClosingEventArgs
-        Dim e As New FormClosingEventArgs(CloseReason.UserClosing, False)
-        main.GetType().GetMethod("frmMain_FormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main, New Object() {main, e})
-        Return e
-    End Function
-
     <Fact>
     Public Sub WithTheConfirmationOnExitAsksAndNoKeepsTheProgramOpen()
         settings.ConfirmAppExit = True
@@ -41,7 +35,7 @@ Public Class StartExitTests
                                                                 asked = f.Text
                                                                 ClickButton(f, "No")
                                                             End Sub)
-            Assert.True(Closing().Cancel)
+            Assert.True(karmaProgram.SaveAsOnClose().Cancel)
             Assert.Equal("Confirmation", asked)
         Finally
             settings.ConfirmAppExit = False
@@ -126,10 +120,8 @@ Public Class StartExitTests
 
     <Fact>
     Public Sub AReceiverCarriesOutWhatTheRemoteSendsAndRereadsItsShowData()
-        Dim song As String = NewFolder() & "Tune.wav"
-        WriteWav(song, 5)
-        ds_Show.dtPlayList.AdddtPlayListRow(1, "", song, "Tune", "Band", "", 5, "00:05", False, 0, 0, 0, 0)
-        main.ReCalcPlayListPlaces()
+        Dim song As String = NewSong("Tune", 5)
+        QueueSong(main, "", song)
 
         ' The remote's Next Song is only sent; its show data is saved with a note to reread it.
         RemoteMode = RemoteModes.Remote

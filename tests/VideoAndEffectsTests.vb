@@ -114,7 +114,7 @@ Public Class VideoAndEffectsTests
     Public Sub Video2CoversTheSecondScreenAndShowsTheNextSingersBetweenSongs()
         main.AddSingerToRotation("Ann")
         main.AddSingerToRotation("Ben")
-        ds_Show.dtPlayList.AdddtPlayListRow(1, "Ben", "/songs/b.mp3", "Ben's Song", "Band", "", 5, "00:05", False, 0, 0, 0, 0)
+        QueueSong(main, "Ben", "/songs/Ben's Song.mp3")
         main.cbViewVideo2.Checked = True
         Dim second As Screen = Screen.AllScreens.First(Function(s) Not s.Primary)
         Assert.True(main.frmVideo2.Visible)
