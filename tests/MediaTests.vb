@@ -119,6 +119,34 @@ Public Class MediaTests
     End Sub
 
     <Fact>
+    Public Sub TheCategoryShownStaysThroughAMediaUpdateAndClosingSavesItWithTheVolume()
+        Dim folder As String = NewFolder()
+        WriteWav(folder & "DJ - Mix.wav", 0.1)
+        ds_Media.MediaFolders.Clear()
+        ds_Media.MediaFolders.AddMediaFoldersRow(folder, False, "Artist - Title", 5, "DJ Music")
+        Dim main As frmMain = karmaProgram.Main
+        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
+        Dim category As Integer = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("DJ Music"))
+        settings.mediaShowAllCategories = False
+        Try
+            main.cbCategories.SelectedRow = main.cbCategories.Rows(category)
+            Dim media As frmMedia = Karma.My.MyProject.Forms.frmMedia
+            media.Show(main)
+            media.cmdUpdate.PerformClick()
+            Assert.Equal("DJ Music", main.cbCategories.Text)
+            Assert.Equal({"Mix"}, ShownTitles())
+
+            main.lblVolumeLevel.Text = "42"
+            karmaProgram.SaveAsOnClose()
+            settings.Reload()
+            Assert.Equal(category, settings.LastMediaCategoryIndex)
+            Assert.Equal(42, settings.Volume)
+        Finally
+            settings.mediaShowAllCategories = True
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SearchKeepsRowsWithEveryWordAndTheTitleButtonSearchesTitlesOnly()
         LoadMedia("Abba|Waterloo|SC01|/a.wav", "Queen|Love of my life|SC02|/b.wav", "Love|Abba song|SC03|/c.wav")
         Dim main As frmMain = karmaProgram.Main

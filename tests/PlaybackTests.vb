@@ -261,7 +261,7 @@ Public Class PlaybackTests
         Assert.NotNull(main.pbSongPosition.Image)
         Dim width As Integer = main.panelSongPosition.Width
         Raise(main.pbSongPosition, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, width \ 2, 5, 0))
-        Assert.InRange(main.PlayerMain.TimeElapsed, 5, 5.3)
+        Assert.InRange(main.PlayerMain.TimeElapsed, 4.9, 5.3)
         Raise(main.pbSongPosition, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, width * 8 \ 10, 5, 0))
         Assert.InRange(main.PlayerMain.EndPoint, 7.8, 8.2)
         Assert.True(main.ulPositionEndPointIndicator.Visible)

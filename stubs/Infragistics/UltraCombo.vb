@@ -1,6 +1,7 @@
 ' Stand-in for Infragistics' UltraCombo (namespace Infragistics.Win.UltraWinGrid): a Windows Forms
 ' combo box that lists its DataSource by DisplayMember, with the rows of a grid and RowSelected
-' raised when a row is picked.
+' raised when another row is picked. It keeps showing its row while its list changes (Mono's combo
+' box drops its selection when its bound table is reset, as by AcceptChanges).
 
 Namespace Infragistics.Win.UltraWinGrid
 
@@ -13,6 +14,9 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly list As New RowList
         Private ReadOnly layout As New UltraGridLayout(Nothing)
         Private ReadOnly appearanceSlot As AppearanceSlot
+        Private view As DataView
+        Private shownRow As DataRow
+        Private listChanging As Boolean
 
         Public Sub New()
             appearanceSlot = New AppearanceSlot(AddressOf ApplyAppearance)
@@ -26,7 +30,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Set(ByVal value As Object)
                 list.Band = layout.Bands(0)
                 list.SetSource(value)
+                If view IsNot Nothing Then
+                    RemoveHandler view.ListChanged, AddressOf ListChangeStarts
+                    RemoveHandler view.ListChanged, AddressOf ListChangeEnds
+                End If
+                view = TryCast(If(TypeOf value Is DataTable, DirectCast(value, DataTable).DefaultView, value), DataView)
+                ' One handler runs before the base combo box takes the change, one after it.
+                If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf ListChangeStarts
                 MyBase.DataSource = value
+                If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf ListChangeEnds
             End Set
         End Property
 
@@ -56,7 +68,23 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            RaiseEvent RowSelected(Me, New RowSelectedEventArgs(SelectedRow))
+            If listChanging Then Return
+            Dim row As UltraGridRow = SelectedRow
+            If If(row Is Nothing, Nothing, row.DataRow) Is shownRow Then Return
+            shownRow = If(row Is Nothing, Nothing, row.DataRow)
+            RaiseEvent RowSelected(Me, New RowSelectedEventArgs(row))
+        End Sub
+
+        Private Sub ListChangeStarts(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            listChanging = True
+        End Sub
+
+        ''' <summary>Shows the row shown before the change again, or none once it has left the list.</summary>
+        Private Sub ListChangeEnds(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            listChanging = False
+            list.EnsureSynced()
+            Dim index As Integer = list.Rows.FindIndex(Function(r) r.DataRow Is shownRow)
+            If index <> SelectedIndex Then SelectedIndex = index
         End Sub
 
         Public Property Appearance() As Appearance
