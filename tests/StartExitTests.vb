@@ -57,25 +57,33 @@ Public Class StartExitTests
     End Sub
 
     <Fact>
-    Public Sub HelpOpensThePageBesideTheProgramAndTheAboutBoxShowsTheTrialAndScrollsTheCredits()
+    Public Sub HelpAndTheWebLinksReachTheDesktopsOpenerAndTheAboutBoxShowsTheVersionTheTrialAndScrollsTheCredits()
         ' The desktop's opener hands the page to the browser named in BROWSER: here a script that notes it.
         Dim folder As String = NewFolder()
         IO.File.WriteAllText(folder & "browser", "#!/bin/sh" & vbLf & "echo ""$1"" > '" & folder & "opened'" & vbLf)
         Process.Start("chmod", "+x '" & folder & "browser'").WaitForExit()
         Environment.SetEnvironmentVariable("BROWSER", folder & "browser")
-        main.MenuHelp.PerformClick()
-        Assert.True(PumpUntil(Function() IO.File.Exists(folder & "opened"), 5000))
-        Dim page As String = IO.File.ReadAllText(folder & "opened").Trim()
+        Dim opened = Function(open As Action) As String
+                         IO.File.Delete(folder & "opened")
+                         open()
+                         Assert.True(PumpUntil(Function() IO.File.Exists(folder & "opened") AndAlso IO.File.ReadAllText(folder & "opened").EndsWith(vbLf), 5000))
+                         Return IO.File.ReadAllText(folder & "opened").Trim()
+                     End Function
+        Dim page As String = opened(Sub() main.MenuHelp.PerformClick())
         Assert.EndsWith("help/index.htm", page)
         Assert.Contains("Karma Help", IO.File.ReadAllText(page))
+        Assert.StartsWith("http://", opened(Sub() main.MenuMP3Gdownloads.PerformClick()))
 
         Using about As New frmAbout
             about.Show()
             Dim start As Integer = about.lblCredits.Top
             Assert.Equal("Trial Mode", about.lblLicensee.Text)
             Assert.Equal(Color.Red, about.lblLicensee.ForeColor)
-            Assert.StartsWith("version ", about.lblVersion.Text)
+            ' Karma's product version is a plain version (the runner's stands in the label here).
+            Assert.Matches("^[0-9.]+$", GetType(frmAbout).Assembly.GetCustomAttributes(GetType(Reflection.AssemblyInformationalVersionAttribute), False).Cast(Of Reflection.AssemblyInformationalVersionAttribute)().Single().InformationalVersion)
+            Assert.Equal("version " & Application.ProductVersion, about.lblVersion.Text)
             Assert.True(PumpUntil(Function() about.lblCredits.Top < start))
+            Assert.StartsWith("http://", opened(Sub() Raise(about.hlLSwebsite, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(about.hlLSwebsite.Links(0)))))
             about.Close()
         End Using
     End Sub

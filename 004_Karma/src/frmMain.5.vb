@@ -484,7 +484,12 @@ Partial Friend NotInheritable Class frmMain
     End Sub
 
     Private Sub MenuMP3Gdownloads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuMP3Gdownloads.Click
-        Process.Start("http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Process.Start("http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
+        Else
+            ' Mono opens no web address by itself: the desktop's opener is given it.
+            Process.Start("xdg-open", "http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
+        End If
     End Sub
 
     Private Sub MenuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelp.Click
