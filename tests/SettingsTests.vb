@@ -183,4 +183,28 @@ Public Class SettingsTests
         Assert.Equal(Padding.Empty, main.frmVideo2.Padding)
     End Sub
 
+    <Fact>
+    Public Sub AnEditButtonOpensSettingsOnItsOwnPageAndTheTabsStillSwitch()
+        Dim shownPages = Function(tabs As TabControl) tabs.TabPages.Cast(Of TabPage)().Where(Function(p) p.Visible).Select(Function(p) p.Name).ToArray()
+        InSettings(Sub(dialog) dialog.tabcontrolMain.SelectTab("tpLayout"))
+        Dim onOpen As String() = Nothing, afterPick As String() = Nothing, video2 As String() = Nothing
+        WhenShown(Function(f) TypeOf f Is frmSettings, Sub(f)
+                                                          Dim dialog As frmSettings = DirectCast(f, frmSettings)
+                                                          onOpen = shownPages(dialog.tabcontrolMain)
+                                                          dialog.tabcontrolMain.SelectTab("tpGeneral")
+                                                          afterPick = shownPages(dialog.tabcontrolMain)
+                                                          dialog.cmdOK.PerformClick()
+                                                      End Sub)
+        Raise(main.cmdEditSFX, "OnClick", EventArgs.Empty)
+        Assert.Equal({"tpSFX"}, onOpen)
+        Assert.Equal({"tpGeneral"}, afterPick)
+
+        WhenShown(Function(f) TypeOf f Is frmSettings, Sub(f)
+                                                          video2 = shownPages(DirectCast(f, frmSettings).tabcontrolMain).Concat(shownPages(DirectCast(f, frmSettings).tabcontrolVideo2)).ToArray()
+                                                          DirectCast(f, frmSettings).cmdOK.PerformClick()
+                                                      End Sub)
+        Raise(main.cmdEditScroller, "OnClick", EventArgs.Empty)
+        Assert.Equal({"tpVideo2", "tpScroller"}, video2)
+    End Sub
+
 End Class

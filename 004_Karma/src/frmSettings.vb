@@ -170,6 +170,16 @@ Partial Friend Class frmSettings
     End Sub
 
     ''' <summary>
+    ''' A tab picked while the dialog is closed (its handles gone) is shown when the dialog opens
+    ''' again; Mono's tab control leaves the page shown before visible too, so that one is hidden.
+    ''' </summary>
+    Private Sub tabcontrol_HandleCreated(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabcontrolMain.HandleCreated, tabcontrolVideo2.HandleCreated
+        For Each page As Control In DirectCast(sender, TabControl).TabPages
+            If page IsNot DirectCast(sender, TabControl).SelectedTab Then page.Visible = False
+        Next
+    End Sub
+
+    ''' <summary>
     ''' A form-level KeyDown only sees keys pressed in child controls when the form's KeyPreview is
     ''' True.
     ''' </summary>
