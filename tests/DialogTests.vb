@@ -26,7 +26,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub TheMediaDialogQueuesTheSongForTheChosenRotationSinger()
+    Public Sub TheMediaDialogQueuesTheSongForTheChosenRotationSingerWithTheNumberTyped()
         Dim song As String = NewFolder() & "SC05 - Band - Queued.wav"
         WriteWav(song, 0.5)
         ds_Show.dtPlayList.Clear()
@@ -37,7 +37,7 @@ Public Class DialogTests
             Using dialog As New frmMediaObject
                 dialog.Show(karmaProgram.Main)
                 dialog.cbSinger.SelectedItem = "Queue Test"
-                dialog.nudPitch.Value = 2
+                dialog.nudPitch.Text = "2"
                 dialog.cmdOK.PerformClick()
             End Using
             Assert.Equal(1, ds_Show.dtPlayList.Rows.Count)
@@ -53,7 +53,7 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub AnEditInThePlaylistDialogReachesTheRow()
+    Public Sub AnEditTypedInThePlaylistDialogReachesTheRow()
         Dim main As frmMain = karmaProgram.Main
         ds_Show.dtPlayList.Clear()
         ds_Show.dtPlayList.AdddtPlayListRow(1, "", "/songs/x.mp3", "X", "Y", "Z", 60, "01:00", False, 0, 0, 0, 0)
@@ -63,8 +63,8 @@ Public Class DialogTests
             SelectedSong.StartPoint = 0 : SelectedSong.EndPoint = 0
             Using dialog As New frmPlaylistObject
                 dialog.Show(main)
-                dialog.nudTempo.Value = -10
-                dialog.nudEndPoint.Value = 42.5D
+                dialog.nudTempo.Text = "-10"
+                dialog.nudEndPoint.Text = "42.5"
                 dialog.chkAutoPlay.Checked = True
                 dialog.cmdOK.PerformClick()
             End Using

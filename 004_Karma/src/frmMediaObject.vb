@@ -41,7 +41,19 @@ Friend Class frmMediaObject
 
     Private Shared Sub SetNumber(ByVal box As NumericUpDown, ByVal value As Double)
         box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, CDec(value)))
+        ' Mono's box can still show text typed before that it never took: the value is shown anew.
+        box.Text = box.Value.ToString("F" & box.DecimalPlaces)
     End Sub
+
+    ''' <summary>
+    ''' The number typed into a box, within its range: Mono's box may not have taken typed text
+    ''' into its Value yet.
+    ''' </summary>
+    Friend Shared Function TypedNumber(ByVal box As NumericUpDown) As Decimal
+        Dim typed As Decimal
+        If Decimal.TryParse(box.Text, typed) Then box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, typed))
+        Return box.Value
+    End Function
 
     ''' <summary>Esc closes; Pause and F1-F12 go to the main window.</summary>
     Friend Shared Sub SongDialogKeyDown(ByVal dialog As Form, ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
@@ -56,7 +68,7 @@ Friend Class frmMediaObject
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' AddToPlaylist keeps the trial limit and places the song.
         frmMain.AddToPlaylist(SelectedSong.Path, SelectedSong.Title, SelectedSong.Artist, SelectedSong.DiscID, _
-                              CSng(nudPitch.Value), CSng(nudTempo.Value), CDbl(nudStartPoint.Value), CDbl(nudEndPoint.Value), cbSinger.Text)
+                              CSng(TypedNumber(nudPitch)), CSng(TypedNumber(nudTempo)), CDbl(TypedNumber(nudStartPoint)), CDbl(TypedNumber(nudEndPoint)), cbSinger.Text)
         Me.Close()
     End Sub
 

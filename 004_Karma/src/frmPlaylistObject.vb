@@ -15,11 +15,11 @@ Friend Class frmPlaylistObject
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         entry.Cells("Singer").Value = cbSinger.Text
-        entry.Cells("Pitch").Value = CSng(nudPitch.Value)
-        entry.Cells("Tempo").Value = CSng(nudTempo.Value)
+        entry.Cells("Pitch").Value = CSng(frmMediaObject.TypedNumber(nudPitch))
+        entry.Cells("Tempo").Value = CSng(frmMediaObject.TypedNumber(nudTempo))
         entry.Cells("AP").Value = chkAutoPlay.Checked
-        entry.Cells("StartPoint").Value = CDbl(nudStartPoint.Value)
-        entry.Cells("EndPoint").Value = CDbl(nudEndPoint.Value)
+        entry.Cells("StartPoint").Value = CDbl(frmMediaObject.TypedNumber(nudStartPoint))
+        entry.Cells("EndPoint").Value = CDbl(frmMediaObject.TypedNumber(nudEndPoint))
         ' A new singer changes the singers' song counts.
         If cbSinger.Text <> SelectedSong.Singer Then frmMain.ReCalcSingerSongQuantities()
         SaveShowData()
