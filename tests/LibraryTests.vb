@@ -23,12 +23,14 @@ Public Class MarqueeTests
     End Sub
 
     <Fact>
-    Public Sub ValuesReachTheHostedMarquee()
+    Public Sub ValuesSetBeforeAndAfterLoadReachTheHostedMarquee()
         Using owner As New Form, marquee As New Marquee
+            marquee.Text = "Now: Bob"
             owner.Controls.Add(marquee)
             owner.Show()
             ' Under Mono the marquee runs on the owner's thread (see Marquee.CreateMarqueeControl).
             Dim control As MarqueeControl = DirectCast(FieldOf(marquee, "MarqueeControl"), MarqueeControl)
+            Assert.Equal("Now: Bob", control.MarqueeTextLabel.Text)
             marquee.Text = "Next: Alice"
             marquee.ForeColor = Color.Yellow
             Assert.Equal("Next: Alice", control.Text)
@@ -58,15 +60,18 @@ Public Class LRMeterTests
     End Sub
 
     <Fact>
-    Public Sub BarsFollowAPlayingStreamAndClearWhenItStops()
+    Public Sub BarsFillAMeterSizedBeforeLoadFollowAPlayingStreamAndClearWhenItStops()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "lrmeter-test.wav")
         WriteWav(path, 0.5)
         Dim stream As Integer = Bass.BASS_StreamCreateFile(path, 0, 0, BASSFlag.BASS_DEFAULT)
         Using owner As New Form, meter As New LRMeter
+            meter.Size = New Size(500, 40)
+            owner.ClientSize = New Size(600, 100)
             owner.Controls.Add(meter)
             owner.Show()
             ' Under Mono the meter runs on the owner's thread (see LRMeter.CreateLRMeterControl).
             Dim control As LRMeterControl = DirectCast(FieldOf(meter, "MarqueeControl"), LRMeterControl)
+            Assert.Equal(New Size(500, 40), control.Size)
             Try
                 meter.RefreshInterval = 10
                 meter.BassStream = stream

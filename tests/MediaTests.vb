@@ -127,6 +127,7 @@ Public Class MediaTests
         Dim main As frmMain = karmaProgram.Main
         Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
         Dim category As Integer = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("DJ Music"))
+        Dim shown = main.cbCategories.SelectedRow
         settings.mediaShowAllCategories = False
         Try
             main.cbCategories.SelectedRow = main.cbCategories.Rows(category)
@@ -143,6 +144,7 @@ Public Class MediaTests
             Assert.Equal(42, settings.Volume)
         Finally
             settings.mediaShowAllCategories = True
+            main.cbCategories.SelectedRow = shown
         End Try
     End Sub
 

@@ -179,6 +179,9 @@ Public Class Marquee
 
             Dim designMarquee As New MarqueeControl()
             designMarquee.SetProxy(proxy)
+            ' SetProxy takes no text or size, and the proxy raises them only when they change.
+            designMarquee.Text = Me.Text
+            designMarquee.Size = Me.Size
             Me.MarqueeControl = designMarquee
 
         Else

@@ -192,6 +192,8 @@ Public Class LRMeter
         If Me.IsDesignTime() OrElse Type.GetType("Mono.Runtime") IsNot Nothing Then
             Dim LRMeterControlInstance As LRMeterControl = New LRMeterControl
             LRMeterControlInstance.SetProxy(proxy)
+            ' As HostForm.SetProxy: the proxy raises Size only when it changes.
+            If Not proxy.Size.IsEmpty Then LRMeterControlInstance.Size = proxy.Size
             MarqueeControl = LRMeterControlInstance
         Else
 
