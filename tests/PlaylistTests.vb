@@ -33,21 +33,6 @@ Public Class PlaylistTests
         main.ReCalcPlayListPlaces()
     End Sub
 
-    ''' <summary>A drop on a grid's row, or below its rows when the row is -1.</summary>
-    Private Shared Sub DropOn(ByVal grid As DataGridView, ByVal row As Integer, ByVal data As String, Optional ByVal dragged As Integer = -1)
-        PumpUntil(Function() grid.RowCount = DirectCast(grid, Infragistics.Win.UltraWinGrid.UltraGrid).Rows.Count, 1000)
-        grid.PerformLayout()
-        If dragged >= 0 Then
-            DirectCast(grid, Infragistics.Win.UltraWinGrid.UltraGrid).Selected.Rows.Clear()
-            DirectCast(grid, Infragistics.Win.UltraWinGrid.UltraGrid).Rows(dragged).Selected = True
-        End If
-        Dim target As Rectangle = grid.GetRowDisplayRectangle(If(row < 0, grid.RowCount - 1, row), False)
-        Dim client As New Point(target.X + 5, If(row < 0, target.Bottom + 10, target.Y + target.Height \ 2))
-        If row < 0 AndAlso grid.RowCount = 0 Then client = New Point(5, grid.ColumnHeadersHeight + 10)
-        Dim screen As Point = grid.PointToScreen(client)
-        Raise(grid, "OnDragDrop", New DragEventArgs(New DataObject(data), 0, screen.X, screen.Y, DragDropEffects.Copy, DragDropEffects.Copy))
-    End Sub
-
     Private Function MediaSong(ByVal title As String) As String
         Dim path As String = NewFolder() & title & ".wav"
         WriteWav(path, 0.4)

@@ -136,6 +136,31 @@ Public Class RotationTests
     End Sub
 
     <Fact>
+    Public Sub ASongDraggedInTheSingerDialogTakesItsPlaceInTheirQueueAndThePlaylist()
+        For Each singer In {"Ann", "Ben", "Cid"}
+            main.AddSingerToRotation(singer)
+        Next
+        Queue("Ann", "A1") : Queue("Ben", "B1") : Queue("Cid", "C1") : Queue("Ann", "A2") : Queue("Ann", "A3")
+        main.ReCalcPlayListPlaces()
+        main.MarkSingerAsNext("Ann")
+        Dim singerQueue As String() = Nothing
+        main.ugRotation.Rows(0).Activate()
+        WhenShown(Function(f) TypeOf f Is frmSingerInRotation,
+                  Sub(f)
+                      Dim dialog = DirectCast(f, frmSingerInRotation)
+                      DropOn(dialog.ugSingerPlaylist, 0, CStr(dialog.ugSingerPlaylist.Rows(2).Cells("Place").Value), 2)
+                      singerQueue = ColumnValues(dialog.ugSingerPlaylist, "Title")
+                      Raise(dialog.cmdClose, "OnClick", EventArgs.Empty)
+                  End Sub)
+        Raise(main.ugRotation, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Assert.Equal({"A3", "A1", "A2"}, singerQueue)
+        Assert.Equal({"A3", "B1", "C1", "A1", "A2"}, PlaylistTitles())
+        Dim saved As New dsShow
+        saved.ReadXml(DataShowFilePath)
+        Assert.Equal({"A3", "B1", "C1", "A1", "A2"}, saved.dtPlayList.OrderBy(Function(r) r.Place).Select(Function(r) r.Title).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub SingerSongsAreOrderedRoundRobinFromUpNextAndSingerlessRowsStay()
         For Each singer In {"Ann", "Ben", "Cid"}
             main.AddSingerToRotation(singer)

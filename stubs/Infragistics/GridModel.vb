@@ -1,8 +1,9 @@
 ' Stand-in for Infragistics' grid family (namespace Infragistics.Win.UltraWinGrid): the layout,
 ' bands, columns, rows, cells and selection that UltraGrid and UltraCombo share. Rows stand for the
-' data rows of the bound DataView; their order follows the view's only when the list is bound,
-' rows are added or deleted, or UpdateData or DataBind is called, so a loop that renumbers rows by
-' index sees them stay in place.
+' data rows of the bound DataView; their order follows the view's when the list is bound, rows
+' are added or deleted, a value changed elsewhere (another grid, the table) moves a row, or
+' UpdateData or DataBind is called. A value written through the grid's own cells leaves its rows
+' in place, so a loop that renumbers rows by index sees them stay where they are.
 
 Namespace Infragistics.Win.UltraWinGrid
 
@@ -549,6 +550,8 @@ Namespace Infragistics.Win.UltraWinGrid
         Private WithEvents view As DataView
         Private dirty As Boolean
         Private activeRowValue As UltraGridRow
+        ''' <summary>Set while a cell of this grid writes its value to the data row.</summary>
+        Friend Editing As Boolean
         Public Band As UltraGridBand
 
         Public ReadOnly Property Table() As DataTable
@@ -618,8 +621,11 @@ Namespace Infragistics.Win.UltraWinGrid
         End Sub
 
         Private Sub view_ListChanged(ByVal sender As Object, ByVal e As ComponentModel.ListChangedEventArgs) Handles view.ListChanged
-            Select Case e.ListChangedType
-                Case ComponentModel.ListChangedType.ItemAdded, ComponentModel.ListChangedType.ItemDeleted, ComponentModel.ListChangedType.Reset
+            Dim type As ComponentModel.ListChangedType = e.ListChangedType
+            ' A row that a value written through this grid's own cells moves stays in place.
+            If type = ComponentModel.ListChangedType.ItemMoved AndAlso Editing Then type = ComponentModel.ListChangedType.ItemChanged
+            Select Case type
+                Case ComponentModel.ListChangedType.ItemAdded, ComponentModel.ListChangedType.ItemDeleted, ComponentModel.ListChangedType.Reset, ComponentModel.ListChangedType.ItemMoved
                     If Not dirty Then
                         dirty = True
                         RaiseEvent RowsChanged(Me, EventArgs.Empty)
@@ -751,7 +757,12 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(ByVal v As Object)
                 If row.DataRow.Table.Columns.Contains(key) Then
-                    row.DataRow(key) = If(v, DBNull.Value)
+                    row.Owner.Editing = True
+                    Try
+                        row.DataRow(key) = If(v, DBNull.Value)
+                    Finally
+                        row.Owner.Editing = False
+                    End Try
                 Else
                     unbound(key) = v
                 End If
