@@ -68,6 +68,24 @@ Public Class MediaTests
     End Sub
 
     <Fact>
+    Public Sub RemovingACategoryAddedThisSessionDeletesItsNewFoldersAndKeepsTheOthers()
+        ds_Media.MediaFolders.Clear()
+        ds_Media.MediaFolders.AddMediaFoldersRow("/kept", False, "Artist - Title", 5, "Karaoke")
+        ds_Media.MediaFolders.AcceptChanges()
+        ds_Media.MediaCategories.AddMediaCategoriesRow("Oldies", False)
+        ds_Media.MediaFolders.AddMediaFoldersRow("/oldies", False, "Artist - Title", 5, "Oldies")
+        ds_Media.MediaFolders.AddMediaFoldersRow("/more oldies", False, "Artist - Title", 5, "Oldies")
+        Using categories As New frmMediaCategories
+            categories.Show(karmaProgram.Main)
+            categories.lstCategories.SelectedIndex = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
+            WhenShown(Function(f) f.Text = "Confirmation", Sub(f) ClickButton(f, "Yes"))
+            categories.cmdRemove.PerformClick()
+        End Using
+        Assert.Null(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
+        Assert.Equal({"/kept"}, ds_Media.MediaFolders.Select().Select(Function(r) CStr(r("Path"))).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub UpdateDatabaseReadsEveryTitleFormatAndTheSubfolders()
         Dim root As String = NewFolder()
         ' Title format, file name (a path under the format's folder), disc ID expected.

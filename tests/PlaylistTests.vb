@@ -101,6 +101,7 @@ Public Class PlaylistTests
         DropOn(main.ugPlaylist, 0, "4", 3)
         Assert.Equal("Not Allowed", said)
         Assert.Equal("Hers", Titles()(3))
+        Assert.Equal(Cursors.Default, main.Cursor)
     End Sub
 
     <Fact>

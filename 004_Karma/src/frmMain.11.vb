@@ -76,6 +76,7 @@ Partial Friend NotInheritable Class frmMain
                     ' songs follows the rotation list.
                     If ugPlaylist.Selected.Rows(x).Cells("Singer").Value <> "" Then
                         MsgBox("You may only drag songs without a singer (DJ music).  If you want to change the order of the rotation, change it in the rotation list.", MsgBoxStyle.Information, "Not Allowed")
+                        JobPause(False)
                         Exit Sub
                     End If
                 Next

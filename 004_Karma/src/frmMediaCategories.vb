@@ -58,8 +58,9 @@ Friend Class frmMediaCategories
 
         Me.Cursor = Cursors.WaitCursor
         ' Folders using the category are deleted first so that no folder row is left pointing at a
-        ' removed category.
-        For Each fol In ds_Media.MediaFolders
+        ' removed category. Select() lists the rows first: deleting a folder added since the last
+        ' save takes it out of the table.
+        For Each fol In ds_Media.MediaFolders.Select()
             If fol.MediaCategory = cat.MediaCategory Then
                 fol.Delete()
             End If
