@@ -36,6 +36,18 @@ Public Class RotationTests
         ds_Show.dtPlayList.AdddtPlayListRow(ds_Show.dtPlayList.Rows.Count + 1, singer, "/songs/" & title & ".mp3", title, "", "", 60, "01:00", False, 0, 0, 0, 0)
     End Sub
 
+    ''' <summary>Ann, Ben and Cid in the rotation, the songs ("singer|title") queued, one singer up next.</summary>
+    Private Sub ThreeSingersQueued(ByVal upNext As String, ByVal ParamArray songs As String())
+        For Each singer In {"Ann", "Ben", "Cid"}
+            main.AddSingerToRotation(singer)
+        Next
+        For Each song In songs
+            Queue(song.Split("|"c)(0), song.Split("|"c)(1))
+        Next
+        main.ReCalcPlayListPlaces()
+        main.MarkSingerAsNext(upNext)
+    End Sub
+
     Private Function PlaylistTitles() As String()
         Return ColumnValues(main.ugPlaylist, "Title")
     End Function
@@ -137,12 +149,7 @@ Public Class RotationTests
 
     <Fact>
     Public Sub ASongDraggedInTheSingerDialogTakesItsPlaceInTheirQueueAndThePlaylist()
-        For Each singer In {"Ann", "Ben", "Cid"}
-            main.AddSingerToRotation(singer)
-        Next
-        Queue("Ann", "A1") : Queue("Ben", "B1") : Queue("Cid", "C1") : Queue("Ann", "A2") : Queue("Ann", "A3")
-        main.ReCalcPlayListPlaces()
-        main.MarkSingerAsNext("Ann")
+        ThreeSingersQueued("Ann", "Ann|A1", "Ben|B1", "Cid|C1", "Ann|A2", "Ann|A3")
         Dim singerQueue As String() = Nothing
         main.ugRotation.Rows(0).Activate()
         WhenShown(Function(f) TypeOf f Is frmSingerInRotation,
@@ -162,12 +169,7 @@ Public Class RotationTests
 
     <Fact>
     Public Sub SingerSongsAreOrderedRoundRobinFromUpNextAndSingerlessRowsStay()
-        For Each singer In {"Ann", "Ben", "Cid"}
-            main.AddSingerToRotation(singer)
-        Next
-        Queue("Ann", "A1") : Queue("Ben", "B1") : Queue("", "Filler") : Queue("Ann", "A2") : Queue("Cid", "C1")
-        main.ReCalcPlayListPlaces()
-        main.MarkSingerAsNext("Ben")
+        ThreeSingersQueued("Ben", "Ann|A1", "Ben|B1", "|Filler", "Ann|A2", "Cid|C1")
         Assert.Equal({"B1", "C1", "Filler", "A1", "A2"}, PlaylistTitles())
 
         CurrentSong.Singer = "Cid"
