@@ -62,12 +62,7 @@ Friend Class frmAbout
     End Sub
 
     Private Sub hlLSwebsite_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles hlLSwebsite.LinkClicked
-        If Type.GetType("Mono.Runtime") Is Nothing Then
-            System.Diagnostics.Process.Start("http://www.galriro.example")
-        Else
-            ' Mono opens no web address by itself: the desktop's opener is given it.
-            System.Diagnostics.Process.Start("xdg-open", "http://www.galriro.example")
-        End If
+        OpenWithDesktop("http://www.galriro.example")
     End Sub
 
     Private Sub timerCreditScroll_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timerCreditScroll.Tick

@@ -484,21 +484,11 @@ Partial Friend NotInheritable Class frmMain
     End Sub
 
     Private Sub MenuMP3Gdownloads_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuMP3Gdownloads.Click
-        If Type.GetType("Mono.Runtime") Is Nothing Then
-            Process.Start("http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
-        Else
-            ' Mono opens no web address by itself: the desktop's opener is given it.
-            Process.Start("xdg-open", "http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
-        End If
+        OpenWithDesktop("http://www.karaoke-vendor.example/Links_KaraokeDownloads.aspx")
     End Sub
 
     Private Sub MenuHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuHelp.Click
-        If Type.GetType("Mono.Runtime") Is Nothing Then
-            Process.Start(Application.StartupPath & "\help\index.htm")
-        Else
-            ' Mono opens no document by itself: the desktop's opener is given the page.
-            Process.Start("xdg-open", IO.Path.Combine(Application.StartupPath, "help", "index.htm"))
-        End If
+        OpenWithDesktop(IO.Path.Combine(Application.StartupPath, "help", "index.htm"))
     End Sub
 
     Private Sub MenuAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuAbout.Click

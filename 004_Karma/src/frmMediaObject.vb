@@ -51,7 +51,7 @@ Friend Class frmMediaObject
     ''' </summary>
     Friend Shared Function TypedNumber(ByVal box As NumericUpDown) As Decimal
         Dim typed As Decimal
-        If Decimal.TryParse(box.Text, typed) Then box.Value = Math.Max(box.Minimum, Math.Min(box.Maximum, typed))
+        If Decimal.TryParse(box.Text, typed) Then SetNumber(box, typed)
         Return box.Value
     End Function
 

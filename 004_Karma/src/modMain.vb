@@ -431,4 +431,16 @@ Module modMain
     Public Function ColorToRGB(ByVal Color As Color) As Integer
         Return RGB(Color.R, Color.G, Color.B)
     End Function
+
+    ''' <summary>
+    ''' Opens a web address or a document. Mono opens none by itself: there the desktop's opener is
+    ''' given it.
+    ''' </summary>
+    Friend Sub OpenWithDesktop(ByVal target As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            Process.Start(target)
+        Else
+            Process.Start("xdg-open", target)
+        End If
+    End Sub
 End Module

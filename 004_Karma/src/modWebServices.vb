@@ -115,12 +115,7 @@ Module modWebServices
                         System.Diagnostics.Process.Start(Path, vl.DownloadURL)
                         End
                     Catch ex As Exception
-                        If Type.GetType("Mono.Runtime") Is Nothing Then
-                            System.Diagnostics.Process.Start(vl.ProductPageURL)
-                        Else
-                            ' Mono opens no web address by itself: the desktop's opener is given it.
-                            System.Diagnostics.Process.Start("xdg-open", vl.ProductPageURL)
-                        End If
+                        OpenWithDesktop(vl.ProductPageURL)
                         End
                     End Try
                 End If

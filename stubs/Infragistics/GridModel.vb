@@ -554,6 +554,13 @@ Namespace Infragistics.Win.UltraWinGrid
         Friend Editing As Boolean
         Public Band As UltraGridBand
 
+        ''' <summary>The bound DataView, or Nothing.</summary>
+        Public ReadOnly Property BoundView() As DataView
+            Get
+                Return view
+            End Get
+        End Property
+
         Public ReadOnly Property Table() As DataTable
             Get
                 Return If(view Is Nothing, Nothing, view.Table)

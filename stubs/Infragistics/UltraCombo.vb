@@ -34,7 +34,7 @@ Namespace Infragistics.Win.UltraWinGrid
                     RemoveHandler view.ListChanged, AddressOf ListChangeStarts
                     RemoveHandler view.ListChanged, AddressOf ListChangeEnds
                 End If
-                view = TryCast(If(TypeOf value Is DataTable, DirectCast(value, DataTable).DefaultView, value), DataView)
+                view = list.BoundView
                 ' One handler runs before the base combo box takes the change, one after it.
                 If view IsNot Nothing Then AddHandler view.ListChanged, AddressOf ListChangeStarts
                 MyBase.DataSource = value
@@ -70,8 +70,9 @@ Namespace Infragistics.Win.UltraWinGrid
             MyBase.OnSelectedIndexChanged(e)
             If listChanging Then Return
             Dim row As UltraGridRow = SelectedRow
-            If If(row Is Nothing, Nothing, row.DataRow) Is shownRow Then Return
-            shownRow = If(row Is Nothing, Nothing, row.DataRow)
+            Dim dataRow As DataRow = If(row Is Nothing, Nothing, row.DataRow)
+            If dataRow Is shownRow Then Return
+            shownRow = dataRow
             RaiseEvent RowSelected(Me, New RowSelectedEventArgs(row))
         End Sub
 
