@@ -26,22 +26,30 @@ Public Class DialogTests
     End Sub
 
     <Fact>
-    Public Sub TheMediaDialogQueuesTheSongForTheChosenRotationSingerWithTheNumberTyped()
+    Public Sub TheMediaDialogQueuesTheSongForTheChosenRotationSingerInTurnWithTheNumberTypedAndGivesTheCursorBack()
+        Dim main As frmMain = karmaProgram.Main
         Dim song As String = NewFolder() & "SC05 - Band - Queued.wav"
         WriteWav(song, 0.5)
         ds_Show.dtPlayList.Clear()
+        ds_Show.dtRotation.AdddtRotationRow(98, "First", 0, 0, True, "Up Next")
         ds_Show.dtRotation.AdddtRotationRow(99, "Queue Test", 0, 0, False, "")
         Try
+            QueueSong(main, "First", "/songs/F1.wav")
+            QueueSong(main, "First", "/songs/F2.wav")
             SelectedSong.Path = song : SelectedSong.Title = "Queued" : SelectedSong.Artist = "Band" : SelectedSong.DiscID = "SC05"
             SelectedSong.Singer = "" : SelectedSong.Pitch = 0 : SelectedSong.Tempo = 0 : SelectedSong.StartPoint = 0 : SelectedSong.EndPoint = 0
+            ' The main window opens the dialog under a wait cursor, as a double-click on a song does.
+            main.Cursor = Cursors.WaitCursor
             Using dialog As New frmMediaObject
-                dialog.Show(karmaProgram.Main)
+                dialog.Show(main)
+                Assert.Equal(Cursors.Default, main.Cursor)
                 dialog.cbSinger.SelectedItem = "Queue Test"
                 dialog.nudPitch.Text = "2"
                 dialog.cmdOK.PerformClick()
             End Using
-            Assert.Equal(1, ds_Show.dtPlayList.Rows.Count)
-            Dim queued = ds_Show.dtPlayList(0)
+            Assert.Equal(Cursors.Default, main.Cursor)
+            Assert.Equal({"F1", "Queued", "F2"}, ColumnValues(main.ugPlaylist, "Title"))
+            Dim queued = ds_Show.dtPlayList.First(Function(r) r.Title = "Queued")
             Assert.Equal("Queue Test", queued.Singer)
             Assert.Equal(song, queued.Path)
             Assert.Equal(2.0F, queued.Pitch)

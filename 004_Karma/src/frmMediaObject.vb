@@ -8,6 +8,11 @@ Friend Class frmMediaObject
         ShowSong(Me, SelectedSong)
     End Sub
 
+    Private Sub frmMediaObject_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        'resume frmMain jobs
+        frmMain.JobPause(False)
+    End Sub
+
     ''' <summary>
     ''' Fills a song dialog (this one or frmPlaylistObject) from a song: skin, captions, the
     ''' rotation's singers with the song's own selected, and the numbers.
@@ -69,6 +74,8 @@ Friend Class frmMediaObject
         ' AddToPlaylist keeps the trial limit and places the song.
         frmMain.AddToPlaylist(SelectedSong.Path, SelectedSong.Title, SelectedSong.Artist, SelectedSong.DiscID, _
                               CSng(TypedNumber(nudPitch)), CSng(TypedNumber(nudTempo)), CDbl(TypedNumber(nudStartPoint)), CDbl(TypedNumber(nudEndPoint)), cbSinger.Text)
+        ' A singer's song takes its place in the singers' turn order.
+        If cbSinger.Text <> "" Then frmMain.UpdatePlaylistFromRotationChange()
         Me.Close()
     End Sub
 
