@@ -68,21 +68,44 @@ Public Class MediaTests
     End Sub
 
     <Fact>
-    Public Sub RemovingACategoryAddedThisSessionDeletesItsNewFoldersAndKeepsTheOthers()
+    Public Sub RemovingTheCategoryShownAddedThisSessionDeletesItsNewFoldersShowsTheNextAndClosingSaves()
         ds_Media.MediaFolders.Clear()
         ds_Media.MediaFolders.AddMediaFoldersRow("/kept", False, "Artist - Title", 5, "Karaoke")
         ds_Media.MediaFolders.AcceptChanges()
         ds_Media.MediaCategories.AddMediaCategoriesRow("Oldies", False)
         ds_Media.MediaFolders.AddMediaFoldersRow("/oldies", False, "Artist - Title", 5, "Oldies")
         ds_Media.MediaFolders.AddMediaFoldersRow("/more oldies", False, "Artist - Title", 5, "Oldies")
-        Using categories As New frmMediaCategories
-            categories.Show(karmaProgram.Main)
-            categories.lstCategories.SelectedIndex = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
-            WhenShown(Function(f) f.Text = "Confirmation", Sub(f) ClickButton(f, "Yes"))
-            categories.cmdRemove.PerformClick()
-        End Using
-        Assert.Null(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
-        Assert.Equal({"/kept"}, ds_Media.MediaFolders.Select().Select(Function(r) CStr(r("Path"))).ToArray())
+        Dim place As Integer = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
+        Dim others = ds_Media.MediaCategories.Select(Function(c) c.MediaCategory).Where(Function(c) c <> "Oldies").ToArray()
+        Dim taking As String = others(Math.Min(place, others.Length - 1))
+        LoadMedia("Abba|Waterloo|SC01|/a.wav|Oldies", "DJ|Mix|D1|/b.wav|" & taking)
+        Dim main As frmMain = karmaProgram.Main
+        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
+        Dim shown = main.cbCategories.SelectedRow
+        settings.mediaShowAllCategories = False
+        Try
+            main.cbCategories.SelectedRow = main.cbCategories.Rows(place)
+            Assert.Equal({"Waterloo"}, ShownTitles())
+            Using categories As New frmMediaCategories
+                categories.Show(main)
+                categories.lstCategories.SelectedIndex = place
+                WhenShown(Function(f) f.Text = "Confirmation", Sub(f) ClickButton(f, "Yes"))
+                categories.cmdRemove.PerformClick()
+            End Using
+            Assert.Null(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
+            Assert.Equal({"/kept"}, ds_Media.MediaFolders.Select().Select(Function(r) CStr(r("Path"))).ToArray())
+            Assert.Equal(taking, main.cbCategories.Text)
+            Assert.Equal({"Mix"}, ShownTitles())
+
+            main.lblVolumeLevel.Text = "37"
+            karmaProgram.SaveAsOnClose()
+            settings.Reload()
+            Assert.Equal(Array.IndexOf(others, taking), settings.LastMediaCategoryIndex)
+            Assert.Equal(37, settings.Volume)
+        Finally
+            settings.mediaShowAllCategories = True
+            main.cbCategories.SelectedRow = shown
+        End Try
     End Sub
 
     <Fact>

@@ -1,7 +1,9 @@
 ' Stand-in for Infragistics' UltraCombo (namespace Infragistics.Win.UltraWinGrid): a Windows Forms
 ' combo box that lists its DataSource by DisplayMember, with the rows of a grid and RowSelected
 ' raised when another row is picked. It keeps showing its row while its list changes (Mono's combo
-' box drops its selection when its bound table is reset, as by AcceptChanges).
+' box drops its selection when its bound table is reset, as by AcceptChanges); once its row has
+' left the list, the row that takes its place is shown, as a bound Windows Forms list keeps its
+' position.
 
 Namespace Infragistics.Win.UltraWinGrid
 
@@ -16,6 +18,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private ReadOnly appearanceSlot As AppearanceSlot
         Private view As DataView
         Private shownRow As DataRow
+        Private shownIndex As Integer
         Private listChanging As Boolean
 
         Public Sub New()
@@ -78,14 +81,27 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Private Sub ListChangeStarts(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             listChanging = True
+            shownIndex = SelectedIndex
         End Sub
 
-        ''' <summary>Shows the row shown before the change again, or none once it has left the list.</summary>
+        ''' <summary>
+        ''' Shows the row shown before the change again; once it has left the list, the row now at its
+        ''' place (the last row when it was the last), which is announced.
+        ''' </summary>
         Private Sub ListChangeEnds(ByVal sender As Object, ByVal e As ListChangedEventArgs)
             listChanging = False
             list.EnsureSynced()
             Dim index As Integer = list.Rows.FindIndex(Function(r) r.DataRow Is shownRow)
-            If index <> SelectedIndex Then SelectedIndex = index
+            Dim rowLeft As Boolean = index < 0 AndAlso shownRow IsNot Nothing
+            If rowLeft Then
+                index = Math.Min(shownIndex, list.Rows.Count - 1)
+                shownRow = Nothing
+            End If
+            If index <> SelectedIndex Then
+                SelectedIndex = index
+            ElseIf rowLeft Then
+                OnSelectedIndexChanged(EventArgs.Empty)
+            End If
         End Sub
 
         Public Property Appearance() As Appearance
