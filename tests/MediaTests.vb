@@ -30,6 +30,30 @@ Public Class MediaTests
         Return ColumnValues(karmaProgram.Main.ugMedia, "Title")
     End Function
 
+    ''' <summary>Runs a job with the main window showing one category, then shows all again.</summary>
+    Private Sub WithCategoryShown(ByVal category As Integer, ByVal job As Action)
+        Dim main As frmMain = karmaProgram.Main
+        Dim shown = main.cbCategories.SelectedRow
+        Karma.My.MySettings.Default.mediaShowAllCategories = False
+        Try
+            main.cbCategories.SelectedRow = main.cbCategories.Rows(category)
+            job()
+        Finally
+            Karma.My.MySettings.Default.mediaShowAllCategories = True
+            main.cbCategories.SelectedRow = shown
+        End Try
+    End Sub
+
+    ''' <summary>Changes the volume and closes the main window: the volume and the category shown are saved.</summary>
+    Private Sub ClosingSavesTheVolumeAndCategory(ByVal category As Integer)
+        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
+        karmaProgram.Main.lblVolumeLevel.Text = "42"
+        karmaProgram.SaveAsOnClose()
+        settings.Reload()
+        Assert.Equal(category, settings.LastMediaCategoryIndex)
+        Assert.Equal(42, settings.Volume)
+    End Sub
+
     <Fact>
     Public Sub TheFolderDialogAddsAndSavesAFolderAndTheMediaWindowRemovesIt()
         Dim folder As String = NewFolder()
@@ -80,32 +104,21 @@ Public Class MediaTests
         Dim taking As String = others(Math.Min(place, others.Length - 1))
         LoadMedia("Abba|Waterloo|SC01|/a.wav|Oldies", "DJ|Mix|D1|/b.wav|" & taking)
         Dim main As frmMain = karmaProgram.Main
-        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
-        Dim shown = main.cbCategories.SelectedRow
-        settings.mediaShowAllCategories = False
-        Try
-            main.cbCategories.SelectedRow = main.cbCategories.Rows(place)
-            Assert.Equal({"Waterloo"}, ShownTitles())
-            Using categories As New frmMediaCategories
-                categories.Show(main)
-                categories.lstCategories.SelectedIndex = place
-                WhenShown(Function(f) f.Text = "Confirmation", Sub(f) ClickButton(f, "Yes"))
-                categories.cmdRemove.PerformClick()
-            End Using
-            Assert.Null(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
-            Assert.Equal({"/kept"}, ds_Media.MediaFolders.Select().Select(Function(r) CStr(r("Path"))).ToArray())
-            Assert.Equal(taking, main.cbCategories.Text)
-            Assert.Equal({"Mix"}, ShownTitles())
-
-            main.lblVolumeLevel.Text = "37"
-            karmaProgram.SaveAsOnClose()
-            settings.Reload()
-            Assert.Equal(Array.IndexOf(others, taking), settings.LastMediaCategoryIndex)
-            Assert.Equal(37, settings.Volume)
-        Finally
-            settings.mediaShowAllCategories = True
-            main.cbCategories.SelectedRow = shown
-        End Try
+        WithCategoryShown(place,
+                          Sub()
+                              Assert.Equal({"Waterloo"}, ShownTitles())
+                              Using categories As New frmMediaCategories
+                                  categories.Show(main)
+                                  categories.lstCategories.SelectedIndex = place
+                                  WhenShown(Function(f) f.Text = "Confirmation", Sub(f) ClickButton(f, "Yes"))
+                                  categories.cmdRemove.PerformClick()
+                              End Using
+                              Assert.Null(ds_Media.MediaCategories.FindByMediaCategory("Oldies"))
+                              Assert.Equal({"/kept"}, ds_Media.MediaFolders.Select().Select(Function(r) CStr(r("Path"))).ToArray())
+                              Assert.Equal(taking, main.cbCategories.Text)
+                              Assert.Equal({"Mix"}, ShownTitles())
+                              ClosingSavesTheVolumeAndCategory(Array.IndexOf(others, taking))
+                          End Sub)
     End Sub
 
     <Fact>
@@ -165,28 +178,16 @@ Public Class MediaTests
         WriteWav(folder & "DJ - Mix.wav", 0.1)
         ds_Media.MediaFolders.Clear()
         ds_Media.MediaFolders.AddMediaFoldersRow(folder, False, "Artist - Title", 5, "DJ Music")
-        Dim main As frmMain = karmaProgram.Main
-        Dim settings As Karma.My.MySettings = Karma.My.MySettings.Default
         Dim category As Integer = ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("DJ Music"))
-        Dim shown = main.cbCategories.SelectedRow
-        settings.mediaShowAllCategories = False
-        Try
-            main.cbCategories.SelectedRow = main.cbCategories.Rows(category)
-            Dim media As frmMedia = Karma.My.MyProject.Forms.frmMedia
-            media.Show(main)
-            media.cmdUpdate.PerformClick()
-            Assert.Equal("DJ Music", main.cbCategories.Text)
-            Assert.Equal({"Mix"}, ShownTitles())
-
-            main.lblVolumeLevel.Text = "42"
-            karmaProgram.SaveAsOnClose()
-            settings.Reload()
-            Assert.Equal(category, settings.LastMediaCategoryIndex)
-            Assert.Equal(42, settings.Volume)
-        Finally
-            settings.mediaShowAllCategories = True
-            main.cbCategories.SelectedRow = shown
-        End Try
+        WithCategoryShown(category,
+                          Sub()
+                              Dim media As frmMedia = Karma.My.MyProject.Forms.frmMedia
+                              media.Show(karmaProgram.Main)
+                              media.cmdUpdate.PerformClick()
+                              Assert.Equal("DJ Music", karmaProgram.Main.cbCategories.Text)
+                              Assert.Equal({"Mix"}, ShownTitles())
+                              ClosingSavesTheVolumeAndCategory(category)
+                          End Sub)
     End Sub
 
     <Fact>
@@ -220,14 +221,11 @@ Public Class MediaTests
     Public Sub ChoosingACategoryShowsItsSongsOnly()
         LoadMedia("Abba|Waterloo|SC01|/a.wav|Karaoke", "DJ|Mix|D1|/b.wav|DJ Music")
         Dim main As frmMain = karmaProgram.Main
-        Karma.My.MySettings.Default.mediaShowAllCategories = False
-        Try
-            main.cbCategories.SelectedRow = main.cbCategories.Rows(ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("DJ Music")))
-            Assert.Equal({"Mix"}, ShownTitles())
-            Assert.True(main.ugMedia.DisplayLayout.Bands(0).Columns("MediaCategory").Hidden)
-        Finally
-            Karma.My.MySettings.Default.mediaShowAllCategories = True
-        End Try
+        WithCategoryShown(ds_Media.MediaCategories.Rows.IndexOf(ds_Media.MediaCategories.FindByMediaCategory("DJ Music")),
+                          Sub()
+                              Assert.Equal({"Mix"}, ShownTitles())
+                              Assert.True(main.ugMedia.DisplayLayout.Bands(0).Columns("MediaCategory").Hidden)
+                          End Sub)
     End Sub
 
     <Fact>
