@@ -179,7 +179,7 @@ Public Class Marquee
 
             Dim designMarquee As New MarqueeControl()
             designMarquee.SetProxy(proxy)
-            ' SetProxy takes no text or size, and the proxy raises them only when they change.
+            ' The proxy holds no text until Text is set, and SetProxy takes no size.
             designMarquee.Text = Me.Text
             designMarquee.Size = Me.Size
             Me.MarqueeControl = designMarquee

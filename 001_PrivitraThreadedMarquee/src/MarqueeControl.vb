@@ -72,8 +72,11 @@ Class MarqueeControl
         Me.BackColor = proxy.BackColor
         Me.ForeColor = proxy.ForeColor
         Me.Font = proxy.Font
+        Me.Text = proxy.Text
         Me.ScrollAmount = proxy.ScrollAmount
-        Me.ScrollInterval = proxy.ScrollInterval
+        If proxy.ScrollInterval > 0 Then
+            Me.ScrollInterval = proxy.ScrollInterval
+        End If
         Me.Scrolling = proxy.Scrolling
 
     End Sub
