@@ -188,6 +188,7 @@ Public Class Marquee
 
             Dim createMarqueeThread As New Threading.Thread( _
                     New System.Threading.ThreadStart(AddressOf CreateThreadedMarquee))
+            createMarqueeThread.IsBackground = True
             createMarqueeThread.Start()
             ' Waits until the worker has set MarqueeControl and marqueeControlHandle, which
             ' SetMarqueeParent needs.

@@ -198,6 +198,7 @@ Public Class LRMeter
         Else
 
             Dim trd As Thread = New Thread(AddressOf CreateLRMeter)
+            trd.IsBackground = True
             trd.Start()
             waitEvent.WaitOne()
         End If
@@ -257,5 +258,13 @@ Public Class LRMeter
 
     Private Sub LRMeter_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         proxy.Size = Size
+    End Sub
+
+    Private Sub LRMeter_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        ' The host form belongs to the meter thread, so it is closed on that thread, which ends its loop.
+        If TypeOf (MarqueeControl) Is System.Windows.Forms.Form AndAlso MarqueeControl.IsHandleCreated Then
+            Dim hostForm As System.Windows.Forms.Form = CType(MarqueeControl, System.Windows.Forms.Form)
+            hostForm.BeginInvoke(New System.Windows.Forms.MethodInvoker(AddressOf hostForm.Close))
+        End If
     End Sub
 End Class
