@@ -143,6 +143,10 @@ Class LRMeterControl
             Return
         End If
         Level = Bass.BASS_ChannelGetLevel(BassStreamValue)
+        If (Level = -1) Then
+            Call ZeroMeters()
+            Return
+        End If
         ' Each word ranges 0 to 32768. For example, a low word of 16384 on a 187 px panel gives
         ' Int(0.5 × 187) = 93 px.
         lblLeftMeter.Width = Int((Utils.LowWord32(Level) / 32768) * (panelLeftMeter.Width))

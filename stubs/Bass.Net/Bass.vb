@@ -268,12 +268,12 @@ Namespace Un4seen.Bass
         End Function
 
         ''' <summary>
-        ''' 0 for a stopped channel; while one plays, a left (low word) and right (high word) level of
-        ''' 0 to 32768 that follows its volume.
+        ''' -1 (an error) for a channel that is not playing or not there; while one plays, a left (low
+        ''' word) and right (high word) level of 0 to 32768 that follows its volume.
         ''' </summary>
         Public Shared Function BASS_ChannelGetLevel(ByVal handle As Integer) As Integer
             Dim c As Channel = Find(handle)
-            If c Is Nothing OrElse Not c.Playing Then Return 0
+            If c Is Nothing OrElse Not c.Playing Then Return -1
             Dim volume As Single = 1
             c.Attributes.TryGetValue(BASSAttribute.BASS_ATTRIB_VOL, volume)
             Dim t As Double = c.SecondsPlayed()
