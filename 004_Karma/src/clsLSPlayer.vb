@@ -317,11 +317,13 @@ Public Class clsLSPlayer
          End Select
       End Get
       Set(ByVal value As Double)
-         ' Any seek cancels a running fade and puts the channel back at OriginalVolume, the level
-         ' saved when Play last started a fade-in.
-         If timerFadeIn.Enabled Then timerFadeIn.Enabled = False
-         If timerFadeOut.Enabled Then timerFadeOut.Enabled = False
-         ChannelVolume = OriginalVolume
+         ' A seek during a fade cancels it and puts the channel back at OriginalVolume, the level
+         ' saved for that fade.
+         If timerFadeIn.Enabled Or timerFadeOut.Enabled Then
+            If timerFadeIn.Enabled Then timerFadeIn.Enabled = False
+            If timerFadeOut.Enabled Then timerFadeOut.Enabled = False
+            ChannelVolume = OriginalVolume
+         End If
          Select Case FileType
             Case FileTypes.AudioOnly, FileTypes.MP3Gkaraoke
                PositionByte = value * ByteTotal
@@ -475,15 +477,12 @@ Public Class clsLSPlayer
             PPCDG2.Visible = False
             picVideo1.Visible = True
             picVideo2.Visible = True
-            SetVideoAspectRatio(Video1AspectRatio, 1)
-            SetVideoAspectRatio(Video2AspectRatio, 2)
             VideoResize(0)
             VideoResize(1)
       End Select
       ' This FX is added with priority 1, after the EQ at priority 0. BASS applies higher
       ' priorities first, so channel mixing happens ahead of the equaliser.
       StreamMixFX = Un4seen.Bass.Bass.BASS_ChannelSetFX(Stream, Un4seen.Bass.BASSFXType.BASS_FX_BFX_MIX, 1)
-      MPX = MPXvalue
 
       Select Case FileType
          Case FileTypes.AudioOnly, FileTypes.MP3Gkaraoke
@@ -494,9 +493,12 @@ Public Class clsLSPlayer
             TimeLength = Un4seen.Bass.AddOn.Video.BassVideo.BASS_Video_GetLength(StreamVideo)
             TimeLengthMS = Un4seen.Bass.Utils.FixTimespan(TimeLength, "MMSS")
       End Select
-      ' This is set last. Until here the VisibleChanged handlers push no position to the lyric
-      ' controls.
+      ' This is set once the streams exist. Until here the VisibleChanged handlers push no
+      ' position to the lyric controls.
       IsLoaded = True
+      MPX = MPXvalue
+      SetVideoAspectRatio(Video1AspectRatio, 1)
+      SetVideoAspectRatio(Video2AspectRatio, 2)
    End Sub
    Friend Sub CloseFile()
       ' CloseFile on an unloaded player does nothing. Stopping first raises PlayingStopped before
@@ -533,11 +535,11 @@ Public Class clsLSPlayer
       End If
       If FadeInTime > 0 Then
          FadeSeconds = FadeInTime
-         OriginalVolume = ChannelVolume
+         If Not timerFadeOut.Enabled Then OriginalVolume = ChannelVolume
       End If
       ' OriginalVolume must be saved above, before this seek, because the PositionFraction setter
-      ' cancels fades and resets the channel to OriginalVolume. Zeroing the volume before the seek
-      ' would be undone by it.
+      ' cancels a running fade and resets the channel to OriginalVolume. Zeroing the volume before
+      ' the seek would be undone by it.
       If FromStart Then PositionInSeconds = StartPoint
       If FadeInTime > 0 Then ChannelVolume = 0.0
 
@@ -787,9 +789,11 @@ Public Class clsLSPlayer
       ' s gives 40 ticks of 0.025. This line reads timerFadeOut.Interval and StartFadeOut reads
       ' timerFadeIn.Interval, so both timers must keep the same interval.
       FadeInterval = CSng(OriginalVolume / (FadeSeconds / (timerFadeOut.Interval / 1000)))
+      timerFadeOut.Enabled = False
       timerFadeIn.Enabled = True
    End Sub
    Private Sub StartFadeOut()
+      If Not timerFadeIn.Enabled And Not timerFadeOut.Enabled Then OriginalVolume = ChannelVolume
       timerFadeIn.Enabled = False
       ' The ramp starts from the current level, not from OriginalVolume: volume 0.8 over 4 s gives
       ' 80 ticks of 0.01. Fade-in is stopped first so the two timers do not push the volume in
@@ -846,43 +850,43 @@ Public Class clsLSPlayer
       eq.lBand = 1
       eq.fCenter = 70
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(1, 0)
       eq.lBand = 2
       eq.fCenter = 180
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(2, 0)
       eq.lBand = 3
       eq.fCenter = 320
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(3, 0)
       eq.lBand = 4
       eq.fCenter = 600
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(4, 0)
       eq.lBand = 5
       eq.fCenter = 1000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(5, 0)
       eq.lBand = 6
       eq.fCenter = 3000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(6, 0)
       eq.lBand = 7
       eq.fCenter = 6000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(7, 0)
       eq.lBand = 8
       eq.fCenter = 12000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(8, 0)
       eq.lBand = 9
       eq.fCenter = 14000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(9, 0)
       eq.lBand = 10
       eq.fCenter = 16000
       Un4seen.Bass.Bass.BASS_FXSetParameters(StreamEQ, eq)
-      UpdateEQBand(0, 0)
+      UpdateEQBand(10, 0)
    End Function
    Friend Sub UpdateEQBand(ByVal band As Integer, ByVal gain As Single)
       Dim eq As New Un4seen.Bass.AddOn.Fx.BASS_BFX_PEAKEQ()
