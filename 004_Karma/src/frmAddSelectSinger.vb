@@ -10,15 +10,18 @@ Friend Class frmAddSelectSinger
         End With
     End Sub
 
-    Private Sub frmAddSelectSinger_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private mListOpenOnEnter As Boolean
 
+    Private Sub frmAddSelectSinger_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+        If e.KeyCode = Keys.Enter Then mListOpenOnEnter = cbSingers.DroppedDown
     End Sub
 
     Private Sub frmAddSelectSinger_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Select Case e.KeyCode
             Case Keys.Enter
-                ' An open list keeps Enter for choosing an item, so only a closed list confirms.
-                If Not cbSingers.DroppedDown Then Call cmdOK_Click(Nothing, Nothing)
+                ' An open list keeps Enter for choosing an item, so only a list closed at key down confirms.
+                If Not mListOpenOnEnter Then Call cmdOK_Click(Nothing, Nothing)
+                mListOpenOnEnter = False
             Case Keys.Escape
                 Call Close()
         End Select
