@@ -458,7 +458,7 @@ Partial Friend NotInheritable Class frmMain
         ' Delete marks each row for removal in the data table rather than just hiding it in the
         ' grid.
         Dim er As dsShow.dtPlayListRow
-        For Each er In ds_Show.dtPlayList
+        For Each er In ds_Show.dtPlayList.Select()
             er.Delete()
         Next
 
@@ -476,7 +476,7 @@ Partial Friend NotInheritable Class frmMain
             Case Keys.Right
                 e.SuppressKeyPress = True
             Case Keys.Enter
-                If ugPlaylist.Rows.Count > 0 Then
+                If ugPlaylist.Rows.Count > 0 AndAlso ugPlaylist.ActiveRow IsNot Nothing Then
                     ' The double-click handler does nothing unless exactly one row is selected. If
                     ' other rows are already selected, Enter opens nothing.
                     ugPlaylist.ActiveRow.Selected = True

@@ -330,10 +330,10 @@ Partial Friend NotInheritable Class frmMain
         End If
         Dim r As dsShow.dtPlayListRow
         Dim rr As dsShow.dtRotationRow
-        For Each rr In ds_Show.dtRotation
+        For Each rr In ds_Show.dtRotation.Select()
             rr.Delete()
         Next
-        For Each r In ds_Show.dtPlayList
+        For Each r In ds_Show.dtPlayList.Select()
             r.Delete()
         Next
 
