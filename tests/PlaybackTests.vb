@@ -51,6 +51,21 @@ Public Class PlaybackTests
     End Sub
 
     <Fact>
+    Public Sub ANextSongWhoseFileIsGoneIsReportedAndStaysQueuedWhileTheSongPlayingStaysCurrent()
+        PlayNext(main, NewSong("Tune", 5))
+        QueueSong(main, "", "/missing/gone.wav")
+        Dim reported As String = Nothing
+        WhenShown(Function(f) f.Text = "Media Not Available", Sub(f)
+                                                                 reported = f.Text
+                                                                 f.Close()
+                                                             End Sub)
+        main.cmdNextSong_MouseDown(Nothing, Nothing)
+        Assert.Equal("Media Not Available", reported)
+        Assert.Equal("Tune", CurrentSong.Title)
+        Assert.Equal({"gone"}, ColumnValues(main.ugPlaylist, "Title"))
+    End Sub
+
+    <Fact>
     Public Sub NextSingerSkipsTheSingerlessSongsAhead()
         main.AddSingerToRotation("Ann")
         QueueSong(main, "", NewSong("Filler", 5))

@@ -22,6 +22,7 @@ Partial Friend NotInheritable Class frmMain
             frmPlaylistObject.cmdClose_Click(Nothing, Nothing)
         End If
 
+        Dim previousSong As SongStructure = CurrentSong
         CurrentSong.Path = ugPlaylist.Rows(0).Cells("Path").Value.ToString
         CurrentSong.Singer = ugPlaylist.Rows(0).Cells("Singer").Value.ToString
         CurrentSong.Title = ugPlaylist.Rows(0).Cells("Title").Value.ToString
@@ -38,6 +39,7 @@ Partial Friend NotInheritable Class frmMain
         ' Runs before the playlist row is deleted, so a missing file leaves the row in place and
         ' the current player untouched.
         If Not SongObjectPathCheck(CurrentSong) Then
+            CurrentSong = previousSong
             MsgBox("Media File Not Found. Check if drive is connected.  If it is connected, its possible that the file has been renamed or deleted, or that the drive letter changed, in which case, you'll need to update the media folder to reflect this and then update the media database.", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly, "Media Not Available")
             Exit Sub
         End If
