@@ -178,6 +178,19 @@ Public Class RotationTests
     End Sub
 
     <Fact>
+    Public Sub ReorderingKeepsTheSongsOfASingerNotInTheRotationAndLeavesThePlaylistWhenNobodyIsUpNext()
+        ThreeSingersQueued("Ann", "Ann|A1", "Zed|Z1", "Ben|B1")
+        Assert.Equal({"A1", "B1", "Z1"}, PlaylistTitles())
+        Assert.Equal({"Ann", "Ben", "Zed"}, ColumnValues(main.ugPlaylist, "Singer"))
+
+        main.ugRotation.Rows(0).Cells("UpNext").Value = False
+        main.ugRotation.UpdateData()
+        main.UpdatePlaylistFromRotationChange()
+        Assert.Equal({"Ann", "Ben", "Zed"}, ColumnValues(main.ugPlaylist, "Singer"))
+        Assert.Equal({"/songs/A1.mp3", "/songs/B1.mp3", "/songs/Z1.mp3"}, ColumnValues(main.ugPlaylist, "Path"))
+    End Sub
+
+    <Fact>
     Public Sub ASongSungByATrackedSingerIsCountedInTheirHistory()
         ds_Main.dtSingers.AdddtSingersRow("Ann", "", "", "", True)
         Dim id As Integer = ds_Main.dtSingers.FindBySinger("Ann").ID

@@ -202,6 +202,7 @@ Partial Friend NotInheritable Class frmMain
         Dim J As Integer
         Dim K As Integer
         Dim iRotationsUpdated As Integer
+        Dim iMissedVisits As Integer
 
         iNextPosition = 0
         For I = 0 To ugRotation.Rows.Count - 1
@@ -243,9 +244,9 @@ Partial Friend NotInheritable Class frmMain
                                            ugPlaylist.Rows(J).Cells("EndPoint").Value)
         Next J
 
-        ' With no singer rows there is nothing to reorder, so the rebuilt table is thrown away and
-        ' the grid stays as it is.
-        If iDataRowNo = 0 Then
+        ' With no singer rows, or no rotation row marked up next, there is nothing to reorder, so
+        ' the rebuilt table is thrown away and the grid stays as it is.
+        If iDataRowNo = 0 Or iNextPosition = 0 Then
             ShowNextSingers()
             Exit Sub
         End If
@@ -256,12 +257,18 @@ Partial Friend NotInheritable Class frmMain
         ' This gives B1,A1,(no singer),A2.
         I = iNextPosition
         iRotationsUpdated = 0
+        iMissedVisits = 0
 
         ' Slots are only refilled when some rotation row is marked up next.
         If I > 0 Then
             Do While iRotationsUpdated < iDataRowNo
+                iMissedVisits = iMissedVisits + 1
+                ' After a full pass of the rotation with no match, the next remaining song of a
+                ' singer not in the rotation takes the next free slot.
                 For K = 0 To ugPlaylist.Rows.Count - 1
-                    If ugPlaylist.Rows(K).Cells("Singer").Value = ugRotation.Rows(I - 1).Cells("Singer").Value Then
+                    If ugPlaylist.Rows(K).Cells("Singer").Value = ugRotation.Rows(I - 1).Cells("Singer").Value _
+                            Or (iMissedVisits > ugRotation.Rows.Count And ugPlaylist.Rows(K).Cells("Singer").Value <> "") Then
+                        iMissedVisits = 0
                         iRotationsUpdated = iRotationsUpdated + 1
                         ' Place is the slot's own 1-based grid position, not the taken song's old
                         ' place.
