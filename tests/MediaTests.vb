@@ -192,7 +192,7 @@ Public Class MediaTests
 
     <Fact>
     Public Sub SearchKeepsRowsWithEveryWordAndTheTitleButtonSearchesTitlesOnly()
-        LoadMedia("Abba|Waterloo|SC01|/a.wav", "Queen|Love of my life|SC02|/b.wav", "Love|Abba song|SC03|/c.wav")
+        LoadMedia("Abba|Waterloo|SC01|/a.wav", "Queen|Love of my life|SC02|/b.wav", "Love|Abba song|SC03|/c.wav", "Abba|Waterloo [live]|SC04|/d.wav")
         Dim main As frmMain = karmaProgram.Main
         main.txtSearch.Focus()
         PumpUntil(Function() main.txtSearch.Focused, 1000)
@@ -204,6 +204,11 @@ Public Class MediaTests
         main.txtSearch.Text = "love"
         Raise(main.cmdTitleSearchOnly, "OnClick", EventArgs.Empty)
         Assert.Equal({"Love of my life"}, ShownTitles())
+
+        ' Brackets and wildcard characters are searched for as they stand.
+        main.txtSearch.Text = "[live]"
+        Raise(main.cmdTitleSearchOnly, "OnClick", EventArgs.Empty)
+        Assert.Equal({"Waterloo [live]"}, ShownTitles())
     End Sub
 
     <Fact>

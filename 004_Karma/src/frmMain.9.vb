@@ -164,7 +164,7 @@ Partial Friend NotInheritable Class frmMain
                 ugMedia.Selected.Rows.Clear()
                 e.SuppressKeyPress = True
             Case System.Windows.Forms.Keys.Enter
-                If ugMedia.Rows.Count > 0 Then
+                If ugMedia.Rows.Count > 0 AndAlso ugMedia.ActiveRow IsNot Nothing Then
                     ' The active row is selected first because the double-click handler exits
                     ' unless exactly one row is selected.
                     ugMedia.ActiveRow.Selected = True
@@ -173,7 +173,7 @@ Partial Friend NotInheritable Class frmMain
                 e.SuppressKeyPress = True
             Case System.Windows.Forms.Keys.Up
                 ' Up on the first row returns focus to the search box.
-                If ugMedia.ActiveRow.Index = 0 Then
+                If ugMedia.ActiveRow IsNot Nothing AndAlso ugMedia.ActiveRow.Index = 0 Then
                     txtSearch.Focus()
                 End If
         End Select
@@ -232,7 +232,7 @@ Partial Friend NotInheritable Class frmMain
             Dim strWordArray() As String
             ' Single quotes are doubled before splitting, so every word stays a valid RowFilter
             ' literal.
-            Dim strInput As String = Replace(txtSearch.Text, "'", "''")
+            Dim strInput As String = EscapeLikeValue(Replace(txtSearch.Text, "'", "''"))
             Dim w As Integer
             ' Each word becomes one group and the groups are ANDed, so every word must match at
             ' least one searched field. For "love you" with Title and Artist this gives (Title
@@ -265,6 +265,20 @@ Partial Friend NotInheritable Class frmMain
         CurrentDrag = modEnums.DragObjects.MediaItem
     End Sub
 
+    Private Function EscapeLikeValue(ByVal value As String) As String
+        ' Wildcard and bracket characters are wrapped in brackets so LIKE matches them literally.
+        Dim sb As New System.Text.StringBuilder(value.Length)
+        For Each c As Char In value
+            Select Case c
+                Case "*"c, "%"c, "["c, "]"c
+                    sb.Append("[").Append(c).Append("]")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString
+    End Function
+
 
 #End Region
 
@@ -296,7 +310,13 @@ Partial Friend NotInheritable Class frmMain
         ds.dtSingers.Clear()
 
 
-        ds.dtSingers.ReadXml(fd.FileName)
+        Try
+            ds.dtSingers.ReadXml(fd.FileName)
+        Catch ex As Exception
+            JobPause(False)
+            MsgBox("There was a problem reading the singer list file.", MsgBoxStyle.Critical, "Operation Failed")
+            Exit Sub
+        End Try
 
         For i As Integer = 0 To ds.dtSingers.Rows.Count - 1
             ' The row count is re-read before every add, so singers already in the rotation count
@@ -403,7 +423,7 @@ Partial Friend NotInheritable Class frmMain
         dr = MsgBox("Are you sure you want to clear the entire list?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo, "Confirm")
         If dr = DialogResult.Yes Then
             Dim rRotation As dsShow.dtRotationRow
-            For Each rRotation In ds_Show.dtRotation
+            For Each rRotation In ds_Show.dtRotation.Select()
                 rRotation.Delete()
             Next
 
@@ -442,7 +462,7 @@ Partial Friend NotInheritable Class frmMain
                 ugRotation.Selected.Rows.Clear()
                 e.SuppressKeyPress = True
             Case Keys.Enter
-                If ugRotation.Rows.Count > 0 Then
+                If ugRotation.Rows.Count > 0 AndAlso ugRotation.ActiveRow IsNot Nothing Then
                     ugRotation.ActiveRow.Selected = True
                     ugRotation_DoubleClickRow(Nothing, Nothing)
                 End If
