@@ -148,9 +148,11 @@ Friend Class frmNowPlaying
             Case Keys.Enter
                 ' Selecting the active row first makes Enter play the same row a double-click
                 ' would. The handler below ignores both of its arguments.
-                Me.ugMedia.ActiveRow.Selected = True
+                If Me.ugMedia.ActiveRow IsNot Nothing Then
+                    Me.ugMedia.ActiveRow.Selected = True
 
-                Me.ugMedia_DoubleClickRow(Nothing, Nothing)
+                    Me.ugMedia_DoubleClickRow(Nothing, Nothing)
+                End If
 
                 e.SuppressKeyPress = True
         End Select
