@@ -27,8 +27,9 @@ Public Class frmRemoteMode
     End Sub
 
     Private Sub cmdBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdBrowse.Click
-        FolderBrowserDialog1.ShowDialog(Me)
-        txtKarmaDataPath.Text = FolderBrowserDialog1.SelectedPath
+        If FolderBrowserDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+            txtKarmaDataPath.Text = FolderBrowserDialog1.SelectedPath
+        End If
     End Sub
 
     Private Sub cmdOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOK.Click
@@ -46,7 +47,7 @@ Public Class frmRemoteMode
             RemoteMode = RemoteModes.Remote
             ' The path is stored with a trailing backslash, so \\host\data is saved as
             ' \\host\data\.
-            My.Settings.RemoteKarmaDataFolderPath = txtKarmaDataPath.Text & "\"
+            My.Settings.RemoteKarmaDataFolderPath = txtKarmaDataPath.Text.TrimEnd("\"c) & "\"
         End If
 
         ' Closing the modal form keeps the form instance alive.
