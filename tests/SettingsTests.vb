@@ -157,6 +157,21 @@ Public Class SettingsTests
         Assert.Equal(Color.DarkRed.ToArgb(), main.BackColor.ToArgb())
         Assert.Equal(Color.Orange.ToArgb(), main.lblTime.ForeColor.ToArgb())
         Assert.Equal(Color.Orange.ToArgb(), settings.skinClockForeColor.ToArgb())
+
+        ' A skin file that holds no skin is refused and changes nothing.
+        IO.File.WriteAllText(skin & "-empty.ksf", "<dsSkin xmlns=""http://tempuri.org/dsSkin.xsd"" />")
+        Dim refused As String = Nothing
+        InSettings(Sub(dialog)
+                       WhenShown(Function(f) f.Text = "Operation Failed", Sub(f)
+                                                                              refused = f.Text
+                                                                              f.Close()
+                                                                          End Sub)
+                       AnswerFileDialog(skin & "-empty.ksf", "Open")
+                       Raise(dialog.cmdLoadSkin, "OnClick", EventArgs.Empty)
+                   End Sub)
+        Assert.Equal("Operation Failed", refused)
+        Assert.Equal(Color.Orange.ToArgb(), settings.skinClockForeColor.ToArgb())
+        Assert.Equal(Color.DarkRed.ToArgb(), main.BackColor.ToArgb())
     End Sub
 
     <Fact>

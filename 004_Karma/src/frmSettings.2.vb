@@ -99,12 +99,19 @@ Partial Friend Class frmSettings
         dr = ofdSkin.ShowDialog
         If dr = DialogResult.Cancel Or Trim(ofdSkin.FileName) = "" Then Exit Sub
 
-        ' Only the first row of the file is read. A file with no rows throws at Rows(0). A missing
-        ' column or a null value makes CInt throw, and nothing here catches it. Settings written
-        ' before the failing line are kept.
+        ' Only the first row of the file is read. Every value is checked before any setting is
+        ' written, so a file that cannot be read leaves all settings as they were.
         Dim ds As New dsSkin
         ds.Skins.Clear()
-        ds.Skins.ReadXml(ofdSkin.FileName)
+        Try
+            ds.Skins.ReadXml(ofdSkin.FileName)
+            For Each col As System.Data.DataColumn In ds.Skins.Columns
+                Dim value As Integer = CInt(ds.Skins.Rows(0).Item(col))
+            Next
+        Catch ex As Exception
+            MsgBox("The skin file could not be read.", MsgBoxStyle.Critical, Title:="Operation Failed")
+            Exit Sub
+        End Try
 
         ' Colours are stored as signed ARGB integers. For example, opaque white is 0xFFFFFFFF,
         ' saved as -1, and Color.FromArgb(-1) turns it back into white. The column names are the
@@ -173,9 +180,9 @@ Partial Friend Class frmSettings
             End Try
         End If
 
-        ' The check is case-sensitive. Any name not ending in lower-case ".ksf" gets the extension
+        ' The check ignores case. Any name not ending in ".ksf" gets the extension
         ' added.
-        If Not sfdSkin.FileName.EndsWith(".ksf") Then
+        If Not sfdSkin.FileName.EndsWith(".ksf", StringComparison.OrdinalIgnoreCase) Then
             sfdSkin.FileName &= ".ksf"
         End If
 
@@ -230,20 +237,38 @@ Partial Friend Class frmSettings
         ' Only Cancel stops here. Any other result goes on to use ofdImage.FileName.
         If dr = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
-        ' The path is stored before the image is loaded. If the file cannot be read as an image,
-        ' FromFile throws and the new path stays saved.
-        My.Settings.Video2BackgroundImagePath = ofdImage.FileName
+        ' The image is loaded before the path is stored. If the file cannot be read as an image,
+        ' the saved path stays as it was.
         ' Each panel gets its own Image from a separate FromFile call. Image.FromFile keeps the
         ' file open for as long as that image lives.
-        pbBackgroundImage.BackgroundImage = System.Drawing.Image.FromFile(My.Settings.Video2BackgroundImagePath)
-        frmMain.frmVideo2.panelVideo.BackgroundImage = System.Drawing.Image.FromFile(My.Settings.Video2BackgroundImagePath)
+        Dim newPreview As System.Drawing.Image = Nothing
+        Dim newVideo As System.Drawing.Image = Nothing
+        Try
+            newPreview = System.Drawing.Image.FromFile(ofdImage.FileName)
+            newVideo = System.Drawing.Image.FromFile(ofdImage.FileName)
+        Catch ex As Exception
+            If newPreview IsNot Nothing Then newPreview.Dispose()
+            MsgBox("The selected file could not be loaded as an image.", MsgBoxStyle.Critical, Title:="Operation Failed")
+            Exit Sub
+        End Try
+        My.Settings.Video2BackgroundImagePath = ofdImage.FileName
+        Dim oldPreview As System.Drawing.Image = pbBackgroundImage.BackgroundImage
+        Dim oldVideo As System.Drawing.Image = frmMain.frmVideo2.panelVideo.BackgroundImage
+        pbBackgroundImage.BackgroundImage = newPreview
+        frmMain.frmVideo2.panelVideo.BackgroundImage = newVideo
+        If oldPreview IsNot Nothing Then oldPreview.Dispose()
+        If oldVideo IsNot Nothing Then oldVideo.Dispose()
     End Sub
 
     Private Sub cmdClearVideo2BackgroundImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClearV2Background.Click
+        Dim oldPreview As System.Drawing.Image = pbBackgroundImage.BackgroundImage
+        Dim oldVideo As System.Drawing.Image = frmMain.frmVideo2.panelVideo.BackgroundImage
         pbBackgroundImage.BackgroundImage = Nothing
         ' An empty path means no background image. The panel's BackColor shows instead.
         My.Settings.Video2BackgroundImagePath = ""
         frmMain.frmVideo2.panelVideo.BackgroundImage = Nothing
+        If oldPreview IsNot Nothing Then oldPreview.Dispose()
+        If oldVideo IsNot Nothing Then oldVideo.Dispose()
 
     End Sub
 
