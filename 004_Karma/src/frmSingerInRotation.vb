@@ -455,7 +455,7 @@ Friend Class frmSingerInRotation
         ' The view is rebuilt on every call, newest history first.
         dvSH = New DataView(dsSH.dtSingerHistory, "", "DateTimeSang DESC", DataViewRowState.CurrentRows)
         Me.ugSingerHistory.DataSource = dvSH
-        Me.ugSingerHistory.DisplayLayout.Bands(0).Columns("DateTimeSang").Format = "MM/d/yy HH:mm tt"
+        Me.ugSingerHistory.DisplayLayout.Bands(0).Columns("DateTimeSang").Format = "MM/d/yy hh:mm tt"
         Me.ugSingerHistory.DisplayLayout.Bands(0).Columns("Path").Hidden = True
         Me.ugSingerHistory.DataBind()
     End Sub
