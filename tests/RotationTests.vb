@@ -221,6 +221,12 @@ Public Class RotationTests
             singers.cmdDelete.PerformClick()
             Assert.Null(ds_Main.dtSingers.FindBySinger("Ann"))
             Assert.Empty(RotationSingers())
+
+            ' Delete All removes the singer added in this window too, and leaves no history to clear.
+            WhenShown(Function(f) f.Text <> singers.Text AndAlso AllControls(f).OfType(Of Button)().Any(Function(b) b.Text.Replace("&", "") = "Yes"), Sub(f) ClickButton(f, "Yes"))
+            singers.cmdDeleteAll.PerformClick()
+            Assert.Equal(0, ds_Main.dtSingers.Rows.Count)
+            Raise(singers.cmdClearSingerHistory, "OnClick", EventArgs.Empty)
         End Using
     End Sub
 

@@ -53,6 +53,7 @@ Friend Class frmSingers
             DeleteSingerHistory(SR.ID)
 
             'remove from singers
+            SR = Nothing
             ds_Main.dtSingers.Rows.Remove(ds_Main.dtSingers.FindBySinger(lstSingers.SelectedValue))
             ClearRecord()
             If lstSingers.Items.Count > 0 Then
@@ -75,7 +76,7 @@ Friend Class frmSingers
         lstSingers.DataSource = Nothing
         dvSingers = Nothing
         Application.DoEvents()
-        For Each r As dsMain.dtSingersRow In ds_Main.dtSingers
+        For Each r As dsMain.dtSingersRow In ds_Main.dtSingers.Select()
             r.Delete()
         Next
         Application.DoEvents()
@@ -275,12 +276,13 @@ Friend Class frmSingers
         ' Newest entries come first.
         dvSH = New DataView(dsSH.dtSingerHistory, "", "DateTimeSang DESC", DataViewRowState.CurrentRows)
         ugSingerHistory.DataSource = dvSH
-        ugSingerHistory.DisplayLayout.Bands(0).Columns("DateTimeSang").Format = "MM/d/yy HH:mm tt"
+        ugSingerHistory.DisplayLayout.Bands(0).Columns("DateTimeSang").Format = "MM/d/yy hh:mm tt"
         ugSingerHistory.DisplayLayout.Bands(0).Columns("Path").Hidden = True
         ugSingerHistory.DataBind()
     End Sub
 
     Private Sub cmdClearSingerHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClearSingerHistory.Click
+        If SR Is Nothing OrElse SR.RowState = DataRowState.Deleted OrElse SR.RowState = DataRowState.Detached Then Exit Sub
         DeleteSingerHistory(SR.ID)
         ' Reloads after clearing so the grid shows the emptied history.
         ShowSingerHistory(SR.ID)
