@@ -155,6 +155,7 @@ Friend Class frmVideo
         Dim headerTextSize As Double = 0.06666666666666667
         Dim singerTextSize As Double = 0.058333333333333334
 
+        If tlpanelNextSingers.Height <= 0 Then Exit Sub
         ' The UltraLabel draws with its Appearance font, so the size is set there and not through
         ' Font.
         lblComingUp.Appearance.FontData.SizeInPoints = tlpanelNextSingers.Height * headerTextSize
