@@ -79,7 +79,7 @@ Module modMain
         If System.IO.Directory.Exists(OldDataSingerHistoryFolderPath) Then
             Dim DirInfo As New System.IO.DirectoryInfo(OldDataSingerHistoryFolderPath)
             For Each f As System.IO.FileSystemInfo In DirInfo.GetFileSystemInfos()
-                Dim fi As System.IO.FileInfo = f
+                Dim fi As System.IO.FileInfo = TryCast(f, System.IO.FileInfo)
                 If TypeOf f Is System.IO.FileInfo AndAlso Not System.IO.File.Exists(DataSingerHistoryFolderPath & fi.Name) Then
                     Try : fi.MoveTo(DataSingerHistoryFolderPath & fi.Name) : Catch ex As Exception : End Try
                 End If
@@ -173,7 +173,7 @@ Module modMain
         ' after the write, so it reads the new contents. Media data sends no command.
         If ds_Main.HasChanges() Then ds_Main.AcceptChanges() : ds_Main.WriteXml(DataMainFilePath, XmlWriteMode.IgnoreSchema) : If RemoteMode <> RemoteModes.None Then SendCommand("ReadDataMain")
         If ds_Media.HasChanges() Then ds_Media.AcceptChanges() : ds_Media.WriteXml(DataMediaFilePath, XmlWriteMode.IgnoreSchema)
-        If ds_Show.HasChanges() Then ds_Show.AcceptChanges() : ds_Show.WriteXml(DataShowFilePath, XmlWriteMode.IgnoreSchema) : If RemoteMode <> RemoteModes.None Then SendCommand("ReadDataShow")
+        If ds_Show.HasChanges() Then ds_Show.WriteXml(DataShowFilePath, XmlWriteMode.IgnoreSchema) : ds_Show.AcceptChanges() : If RemoteMode <> RemoteModes.None Then SendCommand("ReadDataShow")
     End Sub
 
     Friend Sub SaveShowData()
@@ -182,8 +182,12 @@ Module modMain
         frmMain.ugPlaylist.UpdateData()
         frmMain.ugRotation.UpdateData()
         If ds_Show.HasChanges() Then
+            Try
+                ds_Show.WriteXml(DataShowFilePath, XmlWriteMode.IgnoreSchema)
+            Catch ex As Exception
+                Exit Sub
+            End Try
             ds_Show.AcceptChanges()
-            Try : ds_Show.WriteXml(DataShowFilePath, XmlWriteMode.IgnoreSchema) : Catch ex As Exception : End Try
             If RemoteMode <> RemoteModes.None Then SendCommand("ReadDataShow")
         End If
     End Sub
@@ -257,7 +261,7 @@ Module modMain
     ''' <summary>
     ''' The writer replaces any existing file. Returns False if the write fails.
     ''' </summary>
-    Public Function SaveTextFileString(ByVal strData As String, ByVal FullPath As String, Optional ByVal ErrInfo As String = "") As Boolean
+    Public Function SaveTextFileString(ByVal strData As String, ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As Boolean
         SaveTextFileString = False
         Try
 
@@ -408,20 +412,23 @@ Module modMain
     ''' </summary>
     Friend Sub SendCommand(ByVal CommandText As String)
         frmMain.JobPause(True)
-        Dim FilePath As String = ""
-        Select Case RemoteMode
-            Case RemoteModes.Receiver
-                FilePath = ReceiverToRemoteFilePath
-            Case RemoteModes.Remote
-                FilePath = RemoteToReceiverFilePath
-            Case Else
-                Exit Sub
-        End Select
-        Using sw As New System.IO.StreamWriter(FilePath)
-            sw.Write(CommandText)
-            sw.Close()
-        End Using
-        frmMain.JobPause(False)
+        Try
+            Dim FilePath As String = ""
+            Select Case RemoteMode
+                Case RemoteModes.Receiver
+                    FilePath = ReceiverToRemoteFilePath
+                Case RemoteModes.Remote
+                    FilePath = RemoteToReceiverFilePath
+                Case Else
+                    Exit Sub
+            End Select
+            Using sw As New System.IO.StreamWriter(FilePath)
+                sw.Write(CommandText)
+                sw.Close()
+            End Using
+        Finally
+            frmMain.JobPause(False)
+        End Try
     End Sub
 
     ''' <summary>
