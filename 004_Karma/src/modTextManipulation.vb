@@ -16,7 +16,7 @@ Module modTextManipulation
         Return str
     End Function
     Friend Function CleanSQLInt(ByVal num)
-        If num = Nothing Or Trim(CStr(num)) = "" Then
+        If num Is Nothing OrElse Trim(CStr(num)) = "" Then
             num = "NULL"
         Else
             num = Trim(CStr(num))
