@@ -10,7 +10,7 @@ Module modZip
 
             For Each itm As FileSystemItem In aitems
                 If itm.Attributes <> FileAttributes.Directory Then
-                    If LCase(Mid(itm.Name, itm.Name.Length - 3)) = ".cdg" Then
+                    If LCase(Mid(itm.Name, Math.Max(1, itm.Name.Length - 3))) = ".cdg" Then
                         Return True
                     End If
                 End If
@@ -37,7 +37,7 @@ Module modZip
 
             For Each itm As FileSystemItem In aitems
                 If itm.Attributes <> FileAttributes.Directory Then
-                    Extension = LCase(Mid(itm.Name, itm.Name.Length - 3))
+                    Extension = LCase(Mid(itm.Name, Math.Max(1, itm.Name.Length - 3)))
                     If Len(Damned) >= Len(Extension) Then
                         If InStr(Damned, Extension) <> 0 Then
                             Return False
@@ -144,7 +144,12 @@ Module modZip
         Try
 
             If FilePath <> NewPath Then
-                Rename(FilePath, NewPath)
+                If String.Compare(FilePath, NewPath, True) = 0 Then
+                    Rename(FilePath, NewPath & "!")
+                    Rename(NewPath & "!", NewPath)
+                Else
+                    Rename(FilePath, NewPath)
+                End If
             End If
 
             Return RenameZipFileContents(NewPath, NewName)
