@@ -27,10 +27,10 @@ Module modZip
     Public Function ZipContainsUniqueExtensions(ByVal ZipFilePath As String) As Boolean
         Dim Extension As String
 
-        Dim Damned As String
+        Dim SeenExtensions As String
 
         Try
-            Damned = ""
+            SeenExtensions = ""
             Extension = ""
             Dim zarc As New ZipArchive(New DiskFile(ZipFilePath))
             Dim aitems As FileSystemItem() = zarc.GetItems(True)
@@ -38,14 +38,14 @@ Module modZip
             For Each itm As FileSystemItem In aitems
                 If itm.Attributes <> FileAttributes.Directory Then
                     Extension = LCase(Mid(itm.Name, Math.Max(1, itm.Name.Length - 3)))
-                    If Len(Damned) >= Len(Extension) Then
-                        If InStr(Damned, Extension) <> 0 Then
+                    If Len(SeenExtensions) >= Len(Extension) Then
+                        If InStr(SeenExtensions, Extension) <> 0 Then
                             Return False
                         Else
-                            Damned = Damned & Extension
+                            SeenExtensions = SeenExtensions & Extension
                         End If
                     Else
-                        Damned = Damned & Extension
+                        SeenExtensions = SeenExtensions & Extension
                     End If
                 End If
             Next
