@@ -250,9 +250,9 @@ Module modMain
     Public Function LoadTextFileString(ByVal FullPath As String, Optional ByRef ErrInfo As String = "") As String
         Try
             Dim streamR As New System.IO.StreamReader(FullPath)
-            Dim strZB As String = streamR.ReadToEnd
+            Dim strText As String = streamR.ReadToEnd
             streamR.Close()
-            Return strZB
+            Return strText
         Catch ex As Exception
             ErrInfo = ex.Message
             Return Nothing
@@ -327,11 +327,11 @@ Module modMain
     ''' Returns "" when the log is missing or cannot be read.
     ''' </summary>
     Friend Function ReadLastBootPhase() As String
-        Dim ZB As String = ""
+        Dim LastPhase As String = ""
         If System.IO.File.Exists(BootLogFilePath) Then
             Try
                 Using rw As New System.IO.StreamReader(BootLogFilePath)
-                    ZB = rw.ReadToEnd
+                    LastPhase = rw.ReadToEnd
                     rw.Close()
                     Exit Try
                 End Using
@@ -339,7 +339,7 @@ Module modMain
 
             End Try
         End If
-        Return ZB
+        Return LastPhase
     End Function
 
     Friend Sub DeleteBootLog()
