@@ -55,9 +55,9 @@ Partial Friend NotInheritable Class frmMain
         ' Filler songs with no singer don't count toward anyone's Sang total. Only the first
         ' rotation row with the matching name is incremented.
         If CurrentSong.Singer <> "" Then
-            For misc = 0 To ugRotation.Rows.Count - 1
-                If ugRotation.Rows(misc).Cells("Singer").Value = CurrentSong.Singer Then
-                    ugRotation.Rows(misc).Cells("Sang").Value += 1
+            For RotationIndex = 0 To ugRotation.Rows.Count - 1
+                If ugRotation.Rows(RotationIndex).Cells("Singer").Value = CurrentSong.Singer Then
+                    ugRotation.Rows(RotationIndex).Cells("Sang").Value += 1
                     Exit For
                 End If
             Next
