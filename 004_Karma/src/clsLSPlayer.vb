@@ -320,8 +320,8 @@ Public Class clsLSPlayer
          ' A seek during a fade cancels it and puts the channel back at OriginalVolume, the level
          ' saved for that fade.
          If timerFadeIn.Enabled Or timerFadeOut.Enabled Then
-            If timerFadeIn.Enabled Then timerFadeIn.Enabled = False
-            If timerFadeOut.Enabled Then timerFadeOut.Enabled = False
+            timerFadeIn.Enabled = False
+            timerFadeOut.Enabled = False
             ChannelVolume = OriginalVolume
          End If
          Select Case FileType
