@@ -99,19 +99,19 @@ Partial Friend Class frmSettings
         dr = ofdSkin.ShowDialog
         If dr = DialogResult.Cancel Or Trim(ofdSkin.FileName) = "" Then Exit Sub
 
-        ' Only the first row of the file is read. Every value is checked before any setting is
-        ' written, so a file that cannot be read leaves all settings as they were.
+        ' Only the first row of the file is read. A file that cannot be read or holds no skin
+        ' leaves all settings as they were. A colour missing from a row reads as 0.
         Dim ds As New dsSkin
         ds.Skins.Clear()
         Try
             ds.Skins.ReadXml(ofdSkin.FileName)
-            For Each col As System.Data.DataColumn In ds.Skins.Columns
-                Dim value As Integer = CInt(ds.Skins.Rows(0).Item(col))
-            Next
         Catch ex As Exception
+            ds.Skins.Clear()
+        End Try
+        If ds.Skins.Rows.Count = 0 Then
             MsgBox("The skin file could not be read.", MsgBoxStyle.Critical, Title:="Operation Failed")
             Exit Sub
-        End Try
+        End If
 
         ' Colours are stored as signed ARGB integers. For example, opaque white is 0xFFFFFFFF,
         ' saved as -1, and Color.FromArgb(-1) turns it back into white. The column names are the
