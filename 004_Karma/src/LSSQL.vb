@@ -30,9 +30,9 @@ Class LSSQL
 
         Try
             Connection = New SqlConnection(
-                      "workstation id=(Local);packet size=4096;user id=sa;" &
-                      "data source=(Local);persist security info=True;" &
-                      "initial catalog=master;password=")
+                      "workstation id=(Local);packet size=4096;integrated security=SSPI;" &
+                      "data source=(Local);persist security info=False;" &
+                      "initial catalog=master")
             Connection.Open()
             Connected = True
         Catch ex As Exception
